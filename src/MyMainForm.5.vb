@@ -1,0 +1,206 @@
+Imports System.IO
+Partial Public Class MyMainForm
+    Inherits System.Windows.Forms.Form
+
+    Private Const ExtendedStyleLayered As Integer = &H80000
+    Private Const ExtendedStyleCombined As Integer = &HA0000
+    Private Const ExtendedStyleMasked As Integer = &H90000
+    Private Const ThemeMessageCode As Integer = &H319
+    ''PLAY BUTTON 
+    Private Sub PlayButtonClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        PlayMyRadio()
+    End Sub
+    ''REMOVE SELECTED
+    Private Sub RemoveSelectedClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Try
+
+            For Each itm As ListViewItem In Me.StationList.SelectedItems
+                Me.StationList.Items.Remove(itm)
+            Next
+            Me.StationsTab.Text = "Links: " + CStr(Me.StationList.Items.Count)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error")
+        End Try
+    End Sub
+    ''REMOVE ALL
+    Private Sub ClearListClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Me.StationList.Items.Clear()
+        Me.StationsTab.Text = "Links: " + CStr(Me.StationList.Items.Count)
+
+    End Sub
+    ''REMOVE UNSELECTED
+    Private Sub RemoveUnselectedClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        ' With nothing selected the list is left untouched, and SelectedItems(0) below is never
+        ' read on an empty selection.
+        If Me.StationList.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
+
+        Dim index As Integer
+        index = Me.StationList.Items.Count - 1
+        Dim i As Integer
+        For i = index To 0 Step -1
+            ' Only SelectedItems(0) is kept, compared by reference, so with several rows selected
+            ' every row but the first selected one is removed. Walking from the last index down
+            ' means RemoveAt never shifts a row that is still to be checked.
+            If Me.StationList.Items(i) IsNot Me.StationList.SelectedItems(0) Then
+                Me.StationList.Items.RemoveAt(i)
+                ' The tab title is refreshed after each removal so it always shows the current
+                ' count.
+                Me.StationsTab.Text = "Links: " + CStr(Me.StationList.Items.Count)
+            End If
+        Next
+    End Sub
+    ''ADD LINK BUTTON
+    Private Sub AddUrlClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        AddURL.ShowDialog()
+
+    End Sub
+    ''SAVE PLAYLIST
+    Private Sub SaveListClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Try
+            ' False overwrites any earlier file. Write errors are caught below and dropped without
+            ' a message.
+            Using writer As New StreamWriter(Application.StartupPath & "\StLoaDR.tXt", False)
+                For Each itm As String In Me.LogList.Items
+                    writer.WriteLine(itm)
+                Next
+                writer.Close()
+            End Using
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+    ''LOAD PLAYLIST
+    Private Sub LoadListClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Me.LogList.Items.Clear()
+        
+        Try
+            ' Windows file names ignore case, so this reads the same file SaveListClick writes.
+            ' The list is cleared first, so a failed load leaves it empty.
+            Me.LogList.Items.AddRange(File.ReadAllLines(Application.StartupPath & "\StloaDR.tXt"))
+            Me.HistoryTab.Text = "Links: " + CStr(Me.LogList.Items.Count) + " (Loaded)"
+            Me.GetPauseMenuItem().Enabled = True
+        Catch ex As Exception
+            MsgBox("No playlist file was found!", MsgBoxStyle.Information, "Status")
+            Me.HistoryTab.Text = "Links: " + CStr(Me.LogList.Items.Count) + " (not loaded)"
+            Me.GetPauseMenuItem().Enabled = False
+        End Try
+
+    End Sub
+    ''SAVE BUTTON 
+    Private Sub ExportCsvClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Try
+            Dim itemcontent As String = String.Empty
+            Dim path As String = Application.StartupPath & "\Radio.xml"
+            Using writer As New StreamWriter(path, False)
+                For Each item As ListViewItem In Me.StationList.Items
+                    ' Every item needs at least three subitems; a shorter row throws and the error
+                    ' box is shown.
+                    itemcontent = itemcontent + item.Text + "|" + item.SubItems(1).Text + "|" + item.SubItems(2).Text + "|" + item.SubItems(3).Text
+                    writer.WriteLine(itemcontent)
+                Next
+                writer.Close()
+            End Using
+            ' The file ends up holding only the text passed to WriteAllText below; the lines
+            ' written by the loop are deleted here.
+            If My.Computer.FileSystem.FileExists(path) Then
+                My.Computer.FileSystem.DeleteFile(path)
+            End If
+            My.Computer.FileSystem.WriteAllText(path, itemcontent, False)
+        Catch ex As Exception
+            MsgBox("== ERROR ==" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Error while saving")
+        End Try
+
+
+    End Sub
+    Private Sub ImportListClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Dim path As String = Application.StartupPath & "\Radio.xml"
+        Try
+            Dim Contents As String = My.Computer.FileSystem.ReadAllText(path)
+            ' The TextBox is used only to split the file text into lines through its Lines
+            ' property.
+            Dim testBox As New TextBox()
+            testBox.Text = Contents
+            For Each text As String In testBox.Lines
+                Dim stationParts() As String
+                ' Each line needs at least four "|" separated parts. A shorter line, such as an
+                ' empty one, throws and silently stops the import, leaving the rows added so far.
+                stationParts = text.Split("|"c)
+                Dim name As String = stationParts(0)
+                Dim station As String = stationParts(1)
+                Dim description As String = stationParts(2)
+                Dim url As String = stationParts(3)
+                Dim radioStation As ListViewItem = New ListViewItem(name)
+                radioStation.SubItems.Add(station)
+                radioStation.SubItems.Add(description)
+                radioStation.SubItems.Add(url)
+                ' Imported rows are appended to the current list and are not checked for
+                ' duplicates.
+                Me.StationList.Items.AddRange(New ListViewItem() {radioStation})
+                Me.StationsTab.Text = "Links: " + CStr(Me.StationList.Items.Count) + " (Loaded)"
+                Me.GetAboutMenuItem().Enabled = True
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    ''OPEN SETTINGS 
+    Private Sub SettingsClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        RadiozSettings.ShowDialog()
+    End Sub
+    ''TOGGLE MUTE
+    Private Sub ToggleMuteClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        ' Both branches send the same message, so only the menu text tracks the state. Any other
+        ' text leaves it unchanged.
+        If Me.GetExportMenuItem().Text = "Dark Mode" Then
+            SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleLayered))
+            Me.GetExportMenuItem().Text = "Light Mode"
+
+        ElseIf Me.GetExportMenuItem().Text = "Light Mode" Then
+            SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleLayered))
+            Me.GetExportMenuItem().Text = "Dark Mode"
+
+        End If
+    End Sub
+    ''VOLUME UP
+    Private Sub VolumeUpClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleCombined))
+    End Sub
+    ''VOLUME DOWN
+    Private Sub VolumeDownClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleMasked))
+    End Sub
+    ''MINIMIZE BUTTON
+    Private Sub MinimizeClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+    ''CLOSE BUTTON
+    Private Sub ExitClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        
+        End
+    End Sub
+    ''DEBUG LINK TEST
+    Private Sub AboutClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        MsgBox("Please make sure if you added or choosed any link from the playlist." & vbCrLf & vbCrLf & "A remote link is required before debugging.", MsgBoxStyle.Information, "Information")
+    End Sub
+    ''CREDIT , VERSION 1.O
+    Private Sub CreditsClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Credits.ShowDialog()
+    End Sub
+    ''SHOW STATUS 
+    Private Sub HelpClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        MsgBox("Not implemented in the program.", MsgBoxStyle.Information, "Status")
+    End Sub
+    ''JUMP TO WEBPAGE 
+    Private Sub OpenHomepageClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Process.Start("http://links.example?isJumpToRadiozWeb=true")
+    End Sub
+    Private Sub OpenSupportLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Process.Start("http://links.example?isJumpToSourceForgeWeb=true")
+    End Sub
+    Private Sub OpenForumLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+        Process.Start("http://links.example?isJumpToKiwiRadioNet=true")
+    End Sub
+End Class
