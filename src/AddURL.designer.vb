@@ -48,7 +48,7 @@ Partial Class AddURL
         Me.UrlLabel.Name = "Label1"
         Me.UrlLabel.Size = New System.Drawing.Size(64, 13)
         Me.UrlLabel.TabIndex = 1
-        Me.UrlLabel.Text = "Radio name:"
+        Me.UrlLabel.Text = "URL:"
         '
         'NameTextBox
         '
@@ -64,7 +64,7 @@ Partial Class AddURL
         Me.NameLabel.Name = "Label2"
         Me.NameLabel.Size = New System.Drawing.Size(35, 13)
         Me.NameLabel.TabIndex = 3
-        Me.NameLabel.Text = "URL:"
+        Me.NameLabel.Text = "Radio name:"
         '
         'CategoryBox
         '

@@ -7,7 +7,7 @@ Public Class AddURL
         ' And binds tighter than OrElse, so only http .pls, https .pls and http .m3u addresses
         ' pass.
         If UrlTextBox.Text.StartsWith("http://") And UrlTextBox.Text.EndsWith(".pls") OrElse UrlTextBox.Text.StartsWith("https://") And UrlTextBox.Text.EndsWith(".pls") OrElse UrlTextBox.Text.StartsWith("http://") And UrlTextBox.Text.EndsWith(".m3u") Then
-            Dim listitem As ListViewItem = MyMainForm.ListView1.Items.Add(UrlTextBox.Text)
+            Dim listitem As ListViewItem = MyMainForm.StationList.Items.Add(UrlTextBox.Text)
             listitem.SubItems.Add(NameTextBox.Text)
             listitem.SubItems.Add(ItemsListBox.SelectedItem)
             listitem.SubItems.Add(CategoryBox.SelectedItem)
@@ -16,7 +16,7 @@ Public Class AddURL
             Dim item2 As Integer
             Dim itemval As String
 
-            With MyMainForm.ListView1
+            With MyMainForm.StationList
                 ' The new row is last, so an address already listed keeps its earlier row and the
                 ' new one is removed. Matching is exact text.
                 Do While item1 <= .Items.Count - 2
@@ -34,9 +34,9 @@ Public Class AddURL
             MsgBox("Error: Invalid URL supplied. Please re-check the URL", MsgBoxStyle.Exclamation, "Error")
         End If
 
-        Dim infoLabel As Label = MyMainForm.numoflistitems
-        infoLabel.Text = "Stations: " & MyMainForm.ListView1.Items.Count & " )"
-        MyMainForm.MenuSave.Enabled = True
+        Dim infoLabel As Label = MyMainForm.StatusLabel
+        infoLabel.Text = "Stations: " & MyMainForm.StationList.Items.Count & " )"
+        MyMainForm.FileExitMenuItem.Enabled = True
     End Sub
     Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UrlTextBox.TextChanged
         ' An empty string equals Nothing here, so Add stays disabled until both boxes hold text.

@@ -1,38 +1,38 @@
 Partial Class MyMainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents statusStrip As System.Windows.Forms.StatusStrip
-    Friend WithEvents notifyIcon As System.Windows.Forms.NotifyIcon
-    Friend WithEvents statusLabel2 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents statusLabel1 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents statusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusBar As System.Windows.Forms.StatusStrip
+    Friend WithEvents TrayIcon As System.Windows.Forms.NotifyIcon
+    Friend WithEvents ProgressLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStripLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents VersionLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents saveFileDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents openFileDialog As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents menuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem2 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem3 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem4 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem5 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem7 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem8 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem9 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem10 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem11 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem12 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem13 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem14 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem15 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem16 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem17 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem18 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem20 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem21 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem22 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem23 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem24 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem25 As System.Windows.Forms.MenuItem
-    Friend WithEvents menuItem26 As System.Windows.Forms.MenuItem
+    Friend WithEvents FileMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents StopMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents PauseMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileExitMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents OptionsMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileAboutMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents AddMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileRemoveMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents EditMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents ImportMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents RefreshMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MuteMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents VolumeMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileHelpMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents HideMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents ShowMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents PlayMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MinimizeMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents PlaySettingsMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents StationMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents RecordMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents NextMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents PreviousMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FavoritesMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents menuItem27 As System.Windows.Forms.MenuItem
 
-    Friend WithEvents imageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ImageList As System.Windows.Forms.ImageList
 End Class

@@ -10,7 +10,7 @@ Partial Public Class MyMainForm
 	''' from GenreTree() for every comparison, so one selection can run up to 115 description checks
 	''' plus 23 category checks.
 	''' </summary>
-	Private Sub TreeViewAfterSelect(ByVal e As Object, ByVal o As System.Windows.Forms.TreeViewEventArgs)
+	Private Sub TreeViewAfterSelect(ByVal e As Object, ByVal o As System.Windows.Forms.TreeViewEventArgs) Handles GenreTree.AfterSelect
 		' The label shows one fixed resource prefix followed by the node text. It is set before
 		' any matching, so it updates even for nodes that match nothing below.
 		GetVersionLabel().Text = AppText.TextResources.GetText(15328) & GenreTree().SelectedNode.Text
@@ -607,161 +607,161 @@ Partial Public Class MyMainForm
 			' Example: picking a category disables Settings, Stop, Exit and Play; picking a
 			' station next enables all four again.
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44712) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44734) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44748) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44762) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44784) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44802) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44820) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44844) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44856) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44868) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44882) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44896) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44918) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44938) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44954) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44968) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44986) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45000) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45014) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45030) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45054) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45082) Then
 
 			SettingsMenuItem().Enabled = False
-			StopButton().Enabled = False
+			OpenMenuItem2().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
@@ -771,7 +771,7 @@ Partial Public Class MyMainForm
 			' category must be added as another ElseIf branch, or selecting it will leave all four
 			' controls enabled.
 			SettingsMenuItem().Enabled = True
-			StopButton().Enabled = True
+			OpenMenuItem2().Enabled = True
 			ExitMenuItem().Enabled = True
 			PlayButton().Enabled = True
 		End If

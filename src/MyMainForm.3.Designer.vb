@@ -35,4 +35,7 @@ Partial Class MyMainForm
     Friend WithEvents HelpMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents FavoriteMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents ExportMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents SearchLayout As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Private _components As System.ComponentModel.IContainer
 End Class

@@ -2,15 +2,15 @@ Imports System.Net.NetworkInformation
 
 Partial Public Class MyMainForm
     Inherits System.Windows.Forms.Form
-    Private Sub HandleLinkClicked(ByVal sender As Object, ByVal e As LinkClickedEventArgs)
+    Private Sub HandleLinkClicked(ByVal sender As Object, ByVal e As LinkClickedEventArgs) Handles InfoTextBox.LinkClicked
         Process.Start(e.LinkText)
     End Sub
-    Private Sub ExitApplication(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ExitApplication(ByVal sender As Object, ByVal e As EventArgs) Handles FileHelpMenuItem.Click
         ' End stops the process without running closing events, so the tray icon is hidden first.
         GetTrayIcon().Visible = False
         End
     End Sub
-    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             ' One Try covers all four reads, so the first value that fails to convert skips the
             ' remaining settings, while those already applied stay set.
@@ -62,7 +62,7 @@ Partial Public Class MyMainForm
         Catch
         End Try
     End Sub
-    Private Sub mnuAdd_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub mnuAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutMenuItem.Click
         Me.AddToMyFavorites()
     End Sub
 End Class

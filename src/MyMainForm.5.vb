@@ -7,11 +7,11 @@ Partial Public Class MyMainForm
     Private Const ExtendedStyleMasked As Integer = &H90000
     Private Const ThemeMessageCode As Integer = &H319
     ''PLAY BUTTON 
-    Private Sub PlayButtonClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub PlayButtonClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PlayButton.Click
         PlayMyRadio()
     End Sub
     ''REMOVE SELECTED
-    Private Sub RemoveSelectedClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub RemoveSelectedClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles OptionsMenuItem.Click
         Try
 
             For Each itm As ListViewItem In Me.StationList.SelectedItems
@@ -23,13 +23,13 @@ Partial Public Class MyMainForm
         End Try
     End Sub
     ''REMOVE ALL
-    Private Sub ClearListClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ClearListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles HideMenuItem.Click
         Me.StationList.Items.Clear()
         Me.StationsTab.Text = "Links: " + CStr(Me.StationList.Items.Count)
 
     End Sub
     ''REMOVE UNSELECTED
-    Private Sub RemoveUnselectedClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub RemoveUnselectedClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileRemoveMenuItem.Click
         ' With nothing selected the list is left untouched, and SelectedItems(0) below is never
         ' read on an empty selection.
         If Me.StationList.SelectedItems.Count = 0 Then
@@ -52,12 +52,12 @@ Partial Public Class MyMainForm
         Next
     End Sub
     ''ADD LINK BUTTON
-    Private Sub AddUrlClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub AddUrlClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles SixthMenuItem.Click, ShowMenuItem.Click
         AddURL.ShowDialog()
 
     End Sub
     ''SAVE PLAYLIST
-    Private Sub SaveListClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub SaveListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PauseMenuItem.Click
         Try
             ' False overwrites any earlier file. Write errors are caught below and dropped without
             ' a message.
@@ -73,7 +73,7 @@ Partial Public Class MyMainForm
 
     End Sub
     ''LOAD PLAYLIST
-    Private Sub LoadListClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub LoadListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StopMenuItem.Click
         Me.LogList.Items.Clear()
         
         Try
@@ -90,7 +90,7 @@ Partial Public Class MyMainForm
 
     End Sub
     ''SAVE BUTTON 
-    Private Sub ExportCsvClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ExportCsvClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileExitMenuItem.Click
         Try
             Dim itemcontent As String = String.Empty
             Dim path As String = Application.StartupPath & "\Radio.xml"
@@ -98,7 +98,7 @@ Partial Public Class MyMainForm
                 For Each item As ListViewItem In Me.StationList.Items
                     ' Every item needs at least three subitems; a shorter row throws and the error
                     ' box is shown.
-                    itemcontent = itemcontent + item.Text + "|" + item.SubItems(1).Text + "|" + item.SubItems(2).Text + "|" + item.SubItems(3).Text
+                    itemcontent = itemcontent + item.Text + "|" + item.SubItems(1).Text + "|" + item.SubItems(2).Text + "|" + item.SubItems(3).Text + vbCrLf
                     writer.WriteLine(itemcontent)
                 Next
                 writer.Close()
@@ -115,7 +115,7 @@ Partial Public Class MyMainForm
 
 
     End Sub
-    Private Sub ImportListClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ImportListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileAboutMenuItem.Click
         Dim path As String = Application.StartupPath & "\Radio.xml"
         Try
             Dim Contents As String = My.Computer.FileSystem.ReadAllText(path)
@@ -147,11 +147,11 @@ Partial Public Class MyMainForm
         End Try
     End Sub
     ''OPEN SETTINGS 
-    Private Sub SettingsClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub SettingsClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles OpenMenuItem.Click, PlaySettingsMenuItem.Click
         RadiozSettings.ShowDialog()
     End Sub
     ''TOGGLE MUTE
-    Private Sub ToggleMuteClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ToggleMuteClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ExportMenuItem.Click
         ' Both branches send the same message, so only the menu text tracks the state. Any other
         ' text leaves it unchanged.
         If Me.GetExportMenuItem().Text = "Dark Mode" Then
@@ -165,42 +165,42 @@ Partial Public Class MyMainForm
         End If
     End Sub
     ''VOLUME UP
-    Private Sub VolumeUpClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub VolumeUpClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles NextMenuItem.Click
         SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleCombined))
     End Sub
     ''VOLUME DOWN
-    Private Sub VolumeDownClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub VolumeDownClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PreviousMenuItem.Click
         SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleMasked))
     End Sub
     ''MINIMIZE BUTTON
-    Private Sub MinimizeClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub MinimizeClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MinimizeMenuItem.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
     ''CLOSE BUTTON
-    Private Sub ExitClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub ExitClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles AddMenuItem.Click
         
         End
     End Sub
     ''DEBUG LINK TEST
-    Private Sub AboutClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub AboutClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RecordMenuItem.Click
         MsgBox("Please make sure if you added or choosed any link from the playlist." & vbCrLf & vbCrLf & "A remote link is required before debugging.", MsgBoxStyle.Information, "Information")
     End Sub
     ''CREDIT , VERSION 1.O
-    Private Sub CreditsClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub CreditsClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FavoritesMenuItem.Click
         Credits.ShowDialog()
     End Sub
     ''SHOW STATUS 
-    Private Sub HelpClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub HelpClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StationMenuItem.Click
         MsgBox("Not implemented in the program.", MsgBoxStyle.Information, "Status")
     End Sub
     ''JUMP TO WEBPAGE 
-    Private Sub OpenHomepageClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenHomepageClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RefreshMenuItem.Click
         Process.Start("http://links.example?isJumpToRadiozWeb=true")
     End Sub
-    Private Sub OpenSupportLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenSupportLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles EditMenuItem.Click
         Process.Start("http://links.example?isJumpToSourceForgeWeb=true")
     End Sub
-    Private Sub OpenForumLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs)
+    Private Sub OpenForumLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MuteMenuItem.Click
         Process.Start("http://links.example?isJumpToKiwiRadioNet=true")
     End Sub
 End Class

@@ -599,24 +599,24 @@ Partial Public Class MyMainForm
         End If
 
         ' The name and the address for these three stations both come from
-        ' AppText.TextResources.KSVGTU9uhh by number. The name and its address use different
+        ' AppText.TextResources.GetText by number. The name and its address use different
         ' numbers, for example 71598 and 71614 here. The list entry must equal whatever that call
         ' returns for the first number. Changing either number changes which station is matched or
         ' where it goes.
-        If LogList.SelectedItem = AppText.TextResources.KSVGTU9uhh(71598) Then
-            PreviewBrowser.Navigate(AppText.TextResources.KSVGTU9uhh(71614))
+        If LogList.SelectedItem = AppText.TextResources.GetText(71598) Then
+            PreviewBrowser.Navigate(AppText.TextResources.GetText(71614))
 
         End If
 
         ' Same pattern as above: 71696 gives the name to match and 71716 gives the address.
-        If LogList.SelectedItem = AppText.TextResources.KSVGTU9uhh(71696) Then
-            PreviewBrowser.Navigate(AppText.TextResources.KSVGTU9uhh(71716))
+        If LogList.SelectedItem = AppText.TextResources.GetText(71696) Then
+            PreviewBrowser.Navigate(AppText.TextResources.GetText(71716))
 
         End If
 
         ' Same pattern: 71814 gives the name and 71830 gives the address.
-        If LogList.SelectedItem = AppText.TextResources.KSVGTU9uhh(71814) Then
-            PreviewBrowser.Navigate(AppText.TextResources.KSVGTU9uhh(71830))
+        If LogList.SelectedItem = AppText.TextResources.GetText(71814) Then
+            PreviewBrowser.Navigate(AppText.TextResources.GetText(71830))
 
         End If
     End Sub

@@ -3,33 +3,33 @@ Partial Public Class MyMainForm
 
     Private Sub OnPlayFavoritesClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles LogList.DoubleClick
 
         Call PlayFavorites()
     End Sub
 
     Private Sub UpdateFavoritesButtons ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles LogList.SelectedIndexChanged
 
         ' All four favourites menu items follow whether a log entry is selected.
         If LogList.SelectedItem = Nothing Then
             RemoveMenuItem.Enabled = False
             HelpMenuItem.Enabled = False
             FavoriteMenuItem.Enabled = False
-            ExportMenuItem.Enabled = False
+            FirstMenuItem.Enabled = False
         Else
             RemoveMenuItem.Enabled = True
             HelpMenuItem.Enabled = True
             FavoriteMenuItem.Enabled = True
-            ExportMenuItem.Enabled = True
+            FirstMenuItem.Enabled = True
         End If
 
     End Sub
 
     Private Sub OnNavigateClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles StationList.ItemActivate
 
         ' This needs at least one selected station; UpdateStationButtons disables the menu items
         ' when there is none.
@@ -38,7 +38,7 @@ Partial Public Class MyMainForm
 
     Private Sub UpdateStationButtons ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles StationList.SelectedIndexChanged
 
         If StationList.SelectedItems.Count = 0 Then
             GetSecondMenuItem.Enabled = False
@@ -56,35 +56,35 @@ Partial Public Class MyMainForm
 
     Private Sub OnAddToFavoritesClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles OpenMenuItem2.Click
 
         Call AddToMyFavorites()
     End Sub
 
     Private Sub OnPlayMyRadioClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles GenreTree.DoubleClick
 
         Call PlayMyRadio()
     End Sub
 
     Private Sub OnAddToFavoritesMenuClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles SettingsMenuItem.Click
 
         Call AddToMyFavorites()
     End Sub
 
     Private Sub OnPlayFavoritesMenuClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles RemoveMenuItem.Click
 
         Call PlayFavorites()
     End Sub
 
     Private Sub RemoveSelectedFavorite ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles HelpMenuItem.Click
 
         Try
             LogList.Items.Remove(LogList.SelectedItem)
@@ -99,7 +99,7 @@ Partial Public Class MyMainForm
 
     Private Sub RemoveUnselectedFavorites ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles FavoriteMenuItem.Click
         Dim i As Integer
 
         Try
@@ -122,7 +122,7 @@ Partial Public Class MyMainForm
 
     Private Sub ClearFavorites ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles FirstMenuItem.Click
 
         LogList.Items.Clear()
 
@@ -134,14 +134,14 @@ Partial Public Class MyMainForm
             RemoveMenuItem.Enabled = False
             HelpMenuItem.Enabled = False
             FavoriteMenuItem.Enabled = False
-            ExportMenuItem.Enabled = False
+            FirstMenuItem.Enabled = False
         End If
 
     End Sub
 
     Private Sub RemoveSelectedStations ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles SecondMenuItem.Click
 
         ' Any exception is swallowed, and the tab count is then left unchanged.
         Try
@@ -159,7 +159,7 @@ Partial Public Class MyMainForm
 
     Private Sub RemoveUnselectedStations ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles ThirdMenuItem.Click
 
         Dim i As Integer
 
@@ -182,7 +182,7 @@ Partial Public Class MyMainForm
 
     Private Sub ClearStations ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles FourthMenuItem.Click
 
         StationList.Items.Clear()
 
@@ -260,14 +260,14 @@ Partial Public Class MyMainForm
 
     Private Sub OnPlayMyRadioMenuClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles ExitMenuItem.Click
 
         Call PlayMyRadio()
     End Sub
 
     Private Sub OnNavigateMenuClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles FifthMenuItem.Click
 
         PreviewBrowser.Navigate(StationList.SelectedItems(0).Text)
     End Sub

@@ -197,6 +197,7 @@ Partial Class MyMainForm
 		Me.GenreTree = New System.Windows.Forms.TreeView
 		Me.TreePanel = New System.Windows.Forms.Panel
 		Me.LogoPicture = New System.Windows.Forms.PictureBox
+		Me.TrackBar1 = New System.Windows.Forms.TrackBar
 		Me.StatusLabel = New System.Windows.Forms.Label
 		Me.InfoTextBox = New System.Windows.Forms.RichTextBox
 		Me.PreviewBrowser = New System.Windows.Forms.WebBrowser
@@ -303,7 +304,7 @@ Partial Class MyMainForm
 		'
 		Me.ExportMenuItem.Index = 0
 		Me.ExportMenuItem.Shortcut = System.Windows.Forms.Shortcut.F7
-		Me.ExportMenuItem.Text = "Radioz Online"
+		Me.ExportMenuItem.Text = "Dark Mode"
 		'
 		'RefreshMenuItem
 		'
@@ -907,6 +908,7 @@ Partial Class MyMainForm
 		Me.TreePanel.BackColor = System.Drawing.Color.White
 		Me.TreePanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
 		Me.TreePanel.Controls.Add(Me.LogoPicture)
+		Me.TreePanel.Controls.Add(Me.TrackBar1)
 		Me.TreePanel.Controls.Add(Me.PlayButton)
 		Me.TreePanel.Controls.Add(Me.StatusLabel)
 		Me.TreePanel.Controls.Add(Me.InfoTextBox)
@@ -928,6 +930,12 @@ Partial Class MyMainForm
 		Me.LogoPicture.TabIndex = 7
 		Me.LogoPicture.TabStop = False
 		Me.LogoPicture.Visible = False
+		'
+		'TrackBar1
+		'
+		Me.TrackBar1.Dock = System.Windows.Forms.DockStyle.Top
+		Me.TrackBar1.Name = "TrackBar1"
+		Me.TrackBar1.Visible = False
 		'
 		'StatusLabel
 		'

@@ -28,6 +28,10 @@ Partial Class RadiozSettings
         Me.OptionTwoCheckBox = New System.Windows.Forms.CheckBox
         Me.AutoStartCheckBox = New System.Windows.Forms.CheckBox
         Me.Divider = New Radioz.Separator
+        Me.BringToFrontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RadiozToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ChangeVolumeAccoridingToToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ShowEqualizerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SuspendLayout()
         '
         'CloseButton
@@ -91,6 +95,26 @@ Partial Class RadiozSettings
         Me.Divider.Size = New System.Drawing.Size(150, 2)
         Me.Divider.TabIndex = 3
         '
+        'BringToFrontToolStripMenuItem
+        '
+        Me.BringToFrontToolStripMenuItem.CheckOnClick = True
+        Me.BringToFrontToolStripMenuItem.Text = "Bring to front"
+        '
+        'RadiozToolStripMenuItem
+        '
+        Me.RadiozToolStripMenuItem.CheckOnClick = True
+        Me.RadiozToolStripMenuItem.Text = "Starts minimized"
+        '
+        'ChangeVolumeAccoridingToToolStripMenuItem
+        '
+        Me.ChangeVolumeAccoridingToToolStripMenuItem.CheckOnClick = True
+        Me.ChangeVolumeAccoridingToToolStripMenuItem.Text = "Adjust volume automatically"
+        '
+        'ShowEqualizerToolStripMenuItem
+        '
+        Me.ShowEqualizerToolStripMenuItem.CheckOnClick = True
+        Me.ShowEqualizerToolStripMenuItem.Text = "Show equalizer"
+        '
         'RadiozSettings
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -121,4 +145,8 @@ Partial Class RadiozSettings
     Friend WithEvents Divider As Radioz.Separator
     Friend WithEvents SwitchViewCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents TopMostCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents BringToFrontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadiozToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeVolumeAccoridingToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowEqualizerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

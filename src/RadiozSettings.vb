@@ -69,10 +69,10 @@ Public Class RadiozSettings
     Private Sub SwitchViewCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SwitchViewCheckBox.CheckedChanged
         If SwitchViewCheckBox.Checked = True Then
             My.Forms.MyMainForm.TrackBar1.Visible = True
-            My.Forms.MyMainForm.RadiozSkinControl1.Visible = False
+            My.Forms.MyMainForm.LogoPicture.Visible = False
         Else
             My.Forms.MyMainForm.TrackBar1.Visible = False
-            My.Forms.MyMainForm.RadiozSkinControl1.Visible = True
+            My.Forms.MyMainForm.LogoPicture.Visible = True
         End If
         INIWrite(Me.App_Path & "Skins.INI", "Skin", "Glass", SwitchViewCheckBox.CheckState)
     End Sub
