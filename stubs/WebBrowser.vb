@@ -29,7 +29,7 @@ Namespace Mono.WebKit
         Inherits ProxyAttribute
 
         Public Overrides Function CreateInstance(ByVal serverType As Type) As MarshalByRefObject
-            Return CType(New Engine(serverType).GetTransparentProxy(), MarshalByRefObject)
+            Return CType(New Engine().GetTransparentProxy(), MarshalByRefObject)
         End Function
     End Class
 
@@ -40,8 +40,12 @@ Namespace Mono.WebKit
         Private ReadOnly handlers As New Dictionary(Of String, [Delegate])
         Private loaded As Boolean
 
-        Public Sub New(ByVal serverType As Type)
-            MyBase.New(serverType)
+        ''' <summary>
+        ''' A proxy of the interface, not of the class: Mono's finalizer then reaches Shutdown through
+        ''' Invoke like every other call.
+        ''' </summary>
+        Public Sub New()
+            MyBase.New(GetType(IWebBrowser))
         End Sub
 
         Public Property TypeName As String Implements IRemotingTypeInfo.TypeName
