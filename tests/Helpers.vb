@@ -30,7 +30,7 @@ Public Module Helpers
 
     ''' <summary>
     ''' Runs action; the first modal dialog that it opens is handed to reply (if any) and then
-    ''' closed if still open. Returns that dialog, or Nothing when none opened.
+    ''' closed if still open, and disposed. Returns that dialog, or Nothing when none opened.
     ''' </summary>
     Public Function Answer(ByVal action As Action, Optional ByVal reply As Action(Of Form) = Nothing) As Form
         Dim shown As Form = Nothing
@@ -56,6 +56,8 @@ Public Module Helpers
             action()
         Finally
             timer.Dispose()
+            ' Mono's finalizer cannot take apart a dialog whose owner is gone at exit.
+            If shown IsNot Nothing Then shown.Dispose()
         End Try
         If failure IsNot Nothing Then Throw New Exception("in the dialog: " & failure.Message, failure)
         Return shown

@@ -16,4 +16,265 @@ Public Module JobTests
         Check(Window.GenreTree.SelectedNode Is Window.GenreTree.Nodes(1), "the second top node is selected")
         Equal(FormWindowState.Normal, Window.WindowState, "window state")
     End Sub
+
+    Public Sub Job01_StartsMinimizedWhenItsSettingsSaySo()
+        ' The first key that is missing makes CInt fail on its default "False", so the file holds
+        ' the key read before the one tested.
+        File.WriteAllText(ProgramFile("mySettings.ini"), "[Main Window]" & vbCrLf & "Bring to front=0" & vbCrLf & "Starts minimized=1" & vbCrLf)
+        Try
+            Using second As New Radioz.MyMainForm()
+                ' Without a window manager (Xvfb) X keeps the window as it is, so the state is read
+                ' as the program's Load leaves it.
+                Dim started As FormWindowState
+                AddHandler second.Load, Sub() started = second.WindowState
+                second.Show()
+                Equal(FormWindowState.Minimized, started, "window state")
+            End Using
+        Finally
+            File.Delete(ProgramFile("mySettings.ini"))
+        End Try
+    End Sub
+
+    Public Sub Job02_SelectingANodeRunsTheDescriptionAndCategoryChecks()
+        Window.GenreTree.SelectedNode = Window.GenreTree.Nodes(0)
+        Equal("Home", Window.VersionLabel.Text, "status bar: the hidden prefix and the node's text")
+        Check(Window.PlayButton.Enabled AndAlso Window.ExitMenuItem.Enabled AndAlso Window.SettingsMenuItem.Enabled AndAlso Window.OpenMenuItem2.Enabled, "Home counts as a station")
+        Window.GenreTree.SelectedNode = Window.GenreTree.Nodes(2)
+        Equal("", Window.VersionLabel.Text, "status bar")
+        Check(Not (Window.PlayButton.Enabled OrElse Window.ExitMenuItem.Enabled OrElse Window.SettingsMenuItem.Enabled OrElse Window.OpenMenuItem2.Enabled), "an empty text matches the hidden category texts")
+    End Sub
+
+    Public Sub Job03_PlayAndOpenRunPlayMyRadioOnTheSelectedNode()
+        ' The tree's station names are hidden strings: one node gets a name that PlayMyRadio knows.
+        Dim station As TreeNode = Window.GenreTree.Nodes(1).Nodes(0)
+        station.Text = "Accuradio"
+        Try
+            Window.GenreTree.SelectedNode = station
+            Window.PlayButton.PerformClick()
+            Equal("http://www.accuradio.com/", Convert.ToString(Window.PreviewBrowser.Url), "Play")
+            station.Text = "Mixlr"
+            Window.ExitMenuItem.PerformClick()
+            Equal("http://mixlr.com/", Convert.ToString(Window.PreviewBrowser.Url), "Open ->")
+        Finally
+            station.Text = ""
+        End Try
+    End Sub
+
+    Public Sub Job04_AddToFavoritesPutsTheNodeInHistoryOnce()
+        Window.LogList.Items.Clear()
+        Window.GenreTree.SelectedNode = Window.GenreTree.Nodes(0)
+        Window.OpenMenuItem2.PerformClick()
+        Equal("Home", Window.LogList.Items(0), "History")
+        Equal("(The list has 1 Stations)", Window.HistoryTab.Text, "tab")
+        Check(Window.PauseMenuItem.Enabled, "Save as is enabled")
+        For Each item As MenuItem In New MenuItem() {Window.SettingsMenuItem, Window.AboutMenuItem}
+            Dim refusal As Form = Answer(AddressOf item.PerformClick)
+            Check(refusal IsNot Nothing, item.Text & ": the repeated station is refused")
+            Equal("Home Is already in your favorites list. Cannot add it again.", Message(refusal), "message")
+            Equal(1, Window.LogList.Items.Count, "entries")
+        Next
+    End Sub
+
+    Public Sub Job05_PlayingAFavoriteFromAPlaylistSendsTheBrowserToItsStream()
+        File.WriteAllLines(ProgramFile("StLoaDR.tXt"), New String() {"FM99", "المصرية"})
+        Window.StopMenuItem.PerformClick()
+        Window.LogList.SelectedIndex = 1
+        Window.RemoveMenuItem.PerformClick()
+        Equal("http://io.mbc.net/mbcmasr?source=mbconline.com", Convert.ToString(Window.PreviewBrowser.Url), "browser")
+    End Sub
+
+    Public Sub Job06_ManagingFavoritesFollowsTheSelection()
+        Window.LogList.Items.Clear()
+        Window.LogList.Items.AddRange(New Object() {"A", "B", "C"})
+        Dim selectionBound As MenuItem() = {Window.RemoveMenuItem, Window.HelpMenuItem, Window.FavoriteMenuItem, Window.FirstMenuItem}
+        Window.LogList.SelectedIndex = 1
+        Check(selectionBound.All(Function(m) m.Enabled), "the History menu's items are enabled with a selection")
+        Window.HelpMenuItem.PerformClick()
+        Equal("A|C", String.Join("|", Window.LogList.Items.Cast(Of String)()), "after remove")
+        Equal("Favorites (2)", Window.HistoryTab.Text, "tab")
+        Window.LogList.SelectedIndex = 1
+        Window.FavoriteMenuItem.PerformClick()
+        Equal("C", String.Join("|", Window.LogList.Items.Cast(Of String)()), "after remove all but selected")
+        Window.FirstMenuItem.PerformClick()
+        Equal("Favorites (0)", Window.HistoryTab.Text, "after remove all")
+        Check(Not selectionBound.Any(Function(m) m.Enabled), "the History menu's items are disabled without entries")
+        Check(Window.ExportMenuItem.Enabled, "the mute item does not follow the History selection")
+    End Sub
+
+    Public Sub Job07_SaveAsAndOpenKeepTheFavorites()
+        Window.LogList.Items.Clear()
+        Window.LogList.Items.AddRange(New Object() {"One", "Two"})
+        Window.PauseMenuItem.PerformClick()
+        Equal("One|Two", String.Join("|", File.ReadAllLines(ProgramFile("StLoaDR.tXt"))), "StLoaDR.tXt")
+        Window.LogList.Items.Clear()
+        Window.StopMenuItem.PerformClick()
+        Equal("One|Two", String.Join("|", Window.LogList.Items.Cast(Of String)()), "opened")
+        Equal("Links: 2 (Loaded)", Window.HistoryTab.Text, "tab")
+    End Sub
+
+    Public Sub Job07_OpenWithoutAPlaylistSaysSo()
+        File.Delete(ProgramFile("StLoaDR.tXt"))
+        Dim notice As Form = Answer(AddressOf Window.StopMenuItem.PerformClick)
+        Check(notice IsNot Nothing, "a message is shown")
+        Equal("No playlist file was found!", Message(notice), "message")
+        Equal("Links: 0 (not loaded)", Window.HistoryTab.Text, "tab")
+        Check(Not Window.PauseMenuItem.Enabled, "Save as is disabled")
+    End Sub
+
+    Public Sub Job08_AddARadioFromTheDialog()
+        Window.StationList.Items.Clear()
+        Dim labels As String = Nothing
+        Dim addEnabled As New List(Of Boolean)
+        Dim dialog As Form = Answer(AddressOf Window.SixthMenuItem.PerformClick, _
+            Sub(d)
+                Dim add As Radioz.AddURL = CType(d, Radioz.AddURL)
+                labels = add.UrlLabel.Text & "|" & add.NameLabel.Text
+                add.UrlTextBox.Text = ""
+                add.NameTextBox.Text = ""
+                add.UrlTextBox.Text = "http://radio.example/live.pls"
+                addEnabled.Add(add.AddButton.Enabled)
+                add.NameTextBox.Text = "Live"
+                addEnabled.Add(add.AddButton.Enabled)
+                add.AddButton.PerformClick()
+            End Sub)
+        Check(TypeOf dialog Is Radioz.AddURL, "the add-radio dialog opens")
+        Equal("URL:|Radio name:", labels, "the labels name the boxes the dialog reads")
+        Equal("False|True", String.Join("|", addEnabled), "Add is enabled only with both boxes filled")
+        Dim row As ListViewItem = Window.StationList.Items(0)
+        Equal("http://radio.example/live.pls|Live|Unknown|Genre...", String.Join("|", row.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text)), "row")
+        Equal("Stations: 1 )", Window.StatusLabel.Text, "station count")
+        Check(Window.FileExitMenuItem.Enabled, "Save playlist is enabled")
+    End Sub
+
+    Public Sub Job08_TheAddressRuleAndTheDuplicateDrop()
+        Window.StationList.Items.Clear()
+        Dim refused As New List(Of String)
+        Answer(AddressOf Window.ShowMenuItem.PerformClick, _
+            Sub(d)
+                Dim add As Radioz.AddURL = CType(d, Radioz.AddURL)
+                add.NameTextBox.Text = "Radio"
+                For Each address As String In New String() {"http://a.example/1.pls", "https://a.example/2.pls", "http://a.example/3.m3u", "http://a.example/1.pls", "https://a.example/4.m3u", "ftp://a.example/5.pls", "a.example/6.pls", "http://a.example/7.mp3"}
+                    add.UrlTextBox.Text = address
+                    Dim refusal As Form = Answer(AddressOf add.AddButton.PerformClick)
+                    If refusal IsNot Nothing Then refused.Add(address & " " & Message(refusal))
+                Next
+            End Sub)
+        Equal("http://a.example/1.pls|https://a.example/2.pls|http://a.example/3.m3u", String.Join("|", Window.StationList.Items.Cast(Of ListViewItem)().Select(Function(r) r.Text)), "rows")
+        Dim invalid As String = " Error: Invalid URL supplied. Please re-check the URL"
+        Equal("https://a.example/4.m3u" & invalid & "|ftp://a.example/5.pls" & invalid & "|a.example/6.pls" & invalid & "|http://a.example/7.mp3" & invalid, String.Join("|", refused), "refused")
+    End Sub
+
+    Public Sub Job09_OpeningAListedRadioSendsTheBrowserToItsAddress()
+        Window.StationList.Items.Clear()
+        Window.StationList.Items.Add(New ListViewItem(New String() {"http://radio.example/first.pls", "First", "Rock", "Genre..."}))
+        Window.StationList.Items.Add(New ListViewItem(New String() {"http://radio.example/second.m3u", "Second", "Jazz", "Genre..."}))
+        Window.StationList.Items(1).Selected = True
+        Window.FifthMenuItem.PerformClick()
+        Equal("http://radio.example/second.m3u", Convert.ToString(Window.PreviewBrowser.Url), "browser")
+    End Sub
+
+    Public Sub Job10_ManagingListedRadiosFollowsTheSelection()
+        Dim selectionBound As MenuItem() = {Window.SecondMenuItem, Window.ThirdMenuItem, Window.FourthMenuItem, Window.FifthMenuItem}
+        FillStations()
+        Window.StationList.Items(1).Selected = True
+        Check(selectionBound.All(Function(m) m.Enabled), "the Favorites-tab menu's items are enabled with a selection")
+        Window.SecondMenuItem.PerformClick()
+        Equal("A|C", StationNames(), "after remove")
+        Equal("Web Favorites (2)", Window.StationsTab.Text, "tab")
+        Window.StationList.Items(1).Selected = True
+        Window.ThirdMenuItem.PerformClick()
+        Equal("C", StationNames(), "after remove all but selected")
+        Window.FourthMenuItem.PerformClick()
+        Equal("Web Favorites (0)", Window.StationsTab.Text, "after remove all")
+        Check(Not selectionBound.Take(3).Any(Function(m) m.Enabled), "remove items are disabled without rows")
+
+        FillStations()
+        Window.StationList.Items(1).Selected = True
+        Window.OptionsMenuItem.PerformClick()
+        Equal("A|C", StationNames(), "File > Delete")
+        Equal("Links: 2", Window.StationsTab.Text, "tab")
+        Window.StationList.Items(0).Selected = True
+        Window.FileRemoveMenuItem.PerformClick()
+        Equal("A", StationNames(), "File: remove all but selected")
+        Window.HideMenuItem.PerformClick()
+        Equal("Links: 0", Window.StationsTab.Text, "File: remove all")
+    End Sub
+
+    Public Sub Job11_SavePlaylistAndRefreshKeepEveryRow()
+        Window.StationList.Items.Clear()
+        Window.StationList.Items.Add(New ListViewItem(New String() {"http://a.example/1.pls", "One", "Rock", "Genre..."}))
+        Window.StationList.Items.Add(New ListViewItem(New String() {"http://a.example/2.m3u", "Two", "Jazz", "80's"}))
+        Window.FileExitMenuItem.PerformClick()
+        Equal("http://a.example/1.pls|One|Rock|Genre...", File.ReadAllLines(ProgramFile("Radio.xml"))(0), "first line")
+        Equal("http://a.example/2.m3u|Two|Jazz|80's", File.ReadAllLines(ProgramFile("Radio.xml"))(1), "second line")
+        Window.StationList.Items.Clear()
+        Window.FileAboutMenuItem.PerformClick()
+        Equal(2, Window.StationList.Items.Count, "rows read back")
+        Equal("80's", Window.StationList.Items(1).SubItems(3).Text, "second row's category")
+        Check(Window.AboutMenuItem.Enabled, "refresh enables the History menu's add item")
+    End Sub
+
+    Public Sub Job12_SettingsBoxesApplyAndWriteTheirValues()
+        Dim values As New List(Of String)
+        Dim applied As New List(Of Boolean)
+        Dim problem As Form = Nothing
+        Dim runValue As Object = Nothing
+        Dim dialog As Form = Answer(AddressOf Window.OpenMenuItem.PerformClick, _
+            Sub(d)
+                Dim settings As Radioz.RadiozSettings = CType(d, Radioz.RadiozSettings)
+                problem = Answer(Sub() settings.AutoStartCheckBox.Checked = True)
+                settings.SwitchViewCheckBox.Checked = True
+                settings.TopMostCheckBox.Checked = True
+                settings.OptionTwoCheckBox.Checked = True
+                runValue = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run").GetValue(Application.ProductName)
+                values.Add(settings.INIRead(settings.App_Path & "Settings.INI", "OpenAtStart", "Yes !"))
+                values.Add(settings.INIRead(settings.App_Path & "Skins.INI", "Skin", "Glass"))
+                values.Add(settings.INIRead(settings.App_Path & "TopMost.INI", "TopMost", "Yes!"))
+                values.Add(settings.INIRead(settings.App_Path & "Sound.INI", "SoundBox", "Yes !"))
+                applied.AddRange(New Boolean() {Window.TopMost, Window.TrackBar1.Visible, Window.LogoPicture.Visible})
+                settings.AutoStartCheckBox.Checked = False
+                settings.SwitchViewCheckBox.Checked = False
+                settings.TopMostCheckBox.Checked = False
+                applied.AddRange(New Boolean() {Window.TopMost, Window.TrackBar1.Visible, Window.LogoPicture.Visible})
+                settings.CloseButton.PerformClick()
+            End Sub)
+        Check(TypeOf dialog Is Radioz.RadiozSettings, "the settings dialog opens")
+        Check(problem Is Nothing, "starting with the system raised " & If(problem Is Nothing, "", Message(problem)))
+        Equal(Application.ExecutablePath, runValue, "Run value")
+        Equal("1|1|1|1", String.Join("|", values), "Settings, Skins, TopMost and Sound INI values")
+        Equal("True|True|False|False|False|True", String.Join("|", applied), "on top, TrackBar1, skin picture: checked, then unchecked")
+    End Sub
+
+    Public Sub Job13_TheMuteItemTurnsBetweenDarkAndLightMode()
+        Equal("Dark Mode", Window.ExportMenuItem.Text, "mute item")
+        Window.ExportMenuItem.PerformClick()
+        Equal("Light Mode", Window.ExportMenuItem.Text, "after mute")
+        Window.ExportMenuItem.PerformClick()
+        Equal("Dark Mode", Window.ExportMenuItem.Text, "after unmute")
+        Window.NextMenuItem.PerformClick()
+        Window.PreviousMenuItem.PerformClick()
+    End Sub
+
+    Public Sub Job14_MinimizeMinimizesTheWindow()
+        Window.MinimizeMenuItem.PerformClick()
+        Equal(FormWindowState.Minimized, Window.WindowState, "window state")
+        Window.WindowState = FormWindowState.Normal
+    End Sub
+
+    Public Sub Job15_MessagesAndCredits()
+        Equal("Please make sure if you added or choosed any link from the playlist." & vbCrLf & vbCrLf & "A remote link is required before debugging.", Message(Answer(AddressOf Window.RecordMenuItem.PerformClick)), "about")
+        Equal("Not implemented in the program.", Message(Answer(AddressOf Window.StationMenuItem.PerformClick)), "help")
+        Check(TypeOf Answer(AddressOf Window.FavoritesMenuItem.PerformClick) Is Radioz.Credits, "the credits dialog opens")
+    End Sub
+
+    Private Sub FillStations()
+        Window.StationList.Items.Clear()
+        For Each name As String In New String() {"A", "B", "C"}
+            Window.StationList.Items.Add(New ListViewItem(New String() {name, name, "Rock", "Genre..."}))
+        Next
+    End Sub
+
+    Private Function StationNames() As String
+        Return String.Join("|", Window.StationList.Items.Cast(Of ListViewItem)().Select(Function(r) r.Text))
+    End Function
 End Module
