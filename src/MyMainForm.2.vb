@@ -604,7 +604,7 @@ Partial Public Class MyMainForm
 
 			' Every category branch sets the same four controls to False. No earlier state is
 			' saved, so the only way back to enabled is a later selection that reaches the Else.
-			' Example: picking a category disables Settings, Stop, Exit and Play; picking a
+			' Example: picking a category disables Settings, Add to Favorites, Exit and Play; picking a
 			' station next enables all four again.
 			SettingsMenuItem().Enabled = False
 			OpenMenuItem2().Enabled = False

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' What the tests share: the program's main window, its files, checks, and the answering of the
 ''' modal dialogs that a tested path opens, so that none of them waits for a user.

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Runs the tests inside the program as it starts: the program's own application object starts
 ''' it, and once its main window is shown every test of JobTests runs, in order, on the window's
