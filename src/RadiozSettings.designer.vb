@@ -97,22 +97,18 @@ Partial Class RadiozSettings
         '
         'BringToFrontToolStripMenuItem
         '
-        Me.BringToFrontToolStripMenuItem.CheckOnClick = True
         Me.BringToFrontToolStripMenuItem.Text = "Bring to front"
         '
         'RadiozToolStripMenuItem
         '
-        Me.RadiozToolStripMenuItem.CheckOnClick = True
         Me.RadiozToolStripMenuItem.Text = "Starts minimized"
         '
         'ChangeVolumeAccoridingToToolStripMenuItem
         '
-        Me.ChangeVolumeAccoridingToToolStripMenuItem.CheckOnClick = True
         Me.ChangeVolumeAccoridingToToolStripMenuItem.Text = "Adjust volume automatically"
         '
         'ShowEqualizerToolStripMenuItem
         '
-        Me.ShowEqualizerToolStripMenuItem.CheckOnClick = True
         Me.ShowEqualizerToolStripMenuItem.Text = "Show equalizer"
         '
         'RadiozSettings

@@ -175,29 +175,12 @@ Public Module JobTests
 
     Public Sub Job10_ManagingListedRadiosFollowsTheSelection()
         Dim selectionBound As MenuItem() = {Window.SecondMenuItem, Window.ThirdMenuItem, Window.FourthMenuItem, Window.FifthMenuItem}
+        RemoveStations(Window.SecondMenuItem, Window.ThirdMenuItem, Window.FourthMenuItem, Function(n) "Web Favorites (" & n & ")")
+        Check(Not selectionBound.Take(3).Any(Function(m) m.Enabled), "remove items are disabled without rows")
         FillStations()
         Window.StationList.Items(1).Selected = True
         Check(selectionBound.All(Function(m) m.Enabled), "the Favorites-tab menu's items are enabled with a selection")
-        Window.SecondMenuItem.PerformClick()
-        Equal("A|C", StationNames(), "after remove")
-        Equal("Web Favorites (2)", Window.StationsTab.Text, "tab")
-        Window.StationList.Items(1).Selected = True
-        Window.ThirdMenuItem.PerformClick()
-        Equal("C", StationNames(), "after remove all but selected")
-        Window.FourthMenuItem.PerformClick()
-        Equal("Web Favorites (0)", Window.StationsTab.Text, "after remove all")
-        Check(Not selectionBound.Take(3).Any(Function(m) m.Enabled), "remove items are disabled without rows")
-
-        FillStations()
-        Window.StationList.Items(1).Selected = True
-        Window.OptionsMenuItem.PerformClick()
-        Equal("A|C", StationNames(), "File > Delete")
-        Equal("Links: 2", Window.StationsTab.Text, "tab")
-        Window.StationList.Items(0).Selected = True
-        Window.FileRemoveMenuItem.PerformClick()
-        Equal("A", StationNames(), "File: remove all but selected")
-        Window.HideMenuItem.PerformClick()
-        Equal("Links: 0", Window.StationsTab.Text, "File: remove all")
+        RemoveStations(Window.OptionsMenuItem, Window.FileRemoveMenuItem, Window.HideMenuItem, Function(n) "Links: " & n)
     End Sub
 
     Public Sub Job11_SavePlaylistAndRefreshKeepEveryRow()
@@ -265,6 +248,20 @@ Public Module JobTests
         Equal("Please make sure if you added or choosed any link from the playlist." & vbCrLf & vbCrLf & "A remote link is required before debugging.", Message(Answer(AddressOf Window.RecordMenuItem.PerformClick)), "about")
         Equal("Not implemented in the program.", Message(Answer(AddressOf Window.StationMenuItem.PerformClick)), "help")
         Check(TypeOf Answer(AddressOf Window.FavoritesMenuItem.PerformClick) Is Radioz.Credits, "the credits dialog opens")
+    End Sub
+
+    ''' <summary>Rows A, B and C; B removed, then all but C, then all, each through its item.</summary>
+    Private Sub RemoveStations(ByVal removeSelected As MenuItem, ByVal removeOthers As MenuItem, ByVal removeAll As MenuItem, ByVal tabText As Func(Of Integer, String))
+        FillStations()
+        Window.StationList.Items(1).Selected = True
+        removeSelected.PerformClick()
+        Equal("A|C", StationNames(), removeSelected.Text & ": remove selected")
+        Equal(tabText(2), Window.StationsTab.Text, "tab")
+        Window.StationList.Items(1).Selected = True
+        removeOthers.PerformClick()
+        Equal("C", StationNames(), removeOthers.Text & ": remove all but selected")
+        removeAll.PerformClick()
+        Equal(tabText(0), Window.StationsTab.Text, removeAll.Text & ": remove all")
     End Sub
 
     Private Sub FillStations()
