@@ -95,22 +95,6 @@ Partial Class RadiozSettings
         Me.Divider.Size = New System.Drawing.Size(150, 2)
         Me.Divider.TabIndex = 3
         '
-        'BringToFrontToolStripMenuItem
-        '
-        Me.BringToFrontToolStripMenuItem.Text = "Bring to front"
-        '
-        'RadiozToolStripMenuItem
-        '
-        Me.RadiozToolStripMenuItem.Text = "Starts minimized"
-        '
-        'ChangeVolumeAccoridingToToolStripMenuItem
-        '
-        Me.ChangeVolumeAccoridingToToolStripMenuItem.Text = "Adjust volume automatically"
-        '
-        'ShowEqualizerToolStripMenuItem
-        '
-        Me.ShowEqualizerToolStripMenuItem.Text = "Show equalizer"
-        '
         'RadiozSettings
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
