@@ -1,7 +1,9 @@
 /*
  * Stand-in for Windows' kernel32 (libkernel32.so, which Mono loads for `Declare ... Lib "kernel32"`):
  * GetPrivateProfileStringW and WritePrivateProfileStringW, doing the INI file work that their
- * callers in src/ describe. Each call is reported in one line on standard error.
+ * callers in src/ describe: reading a value, or the names of all sections or of a section's keys,
+ * and writing a key's value (the program deletes nothing). Each call is reported in one line on
+ * standard error.
  *
  * Mono hands every `ByVal ... As String` of a Declare over as a UTF-8 `char*`, in and back out, so
  * the text here is UTF-8 and nSize counts bytes. Section and key names match without regard to
@@ -179,47 +181,29 @@ int WritePrivateProfileStringW(const char *section, const char *key, const char 
 {
     IniFile ini;
     char line[8192];
-    int start, end, i, at, ok;
+    int start, end, at, ok;
 
-    fprintf(stderr, "kernel32: WritePrivateProfileStringW [%s] %s=%s in %s\n", section ? section : "(none)",
-            key ? key : "(delete section)", value ? value : "(delete key)", path ? path : "(none)");
-    if (!section || !path) return 0;
+    fprintf(stderr, "kernel32: WritePrivateProfileStringW [%s] %s=%s in %s\n", section, key, value, path);
     ini_load(path, &ini);
     start = find_section(&ini, section, &end);
-    if (!key) {
-        if (start >= 0) {
-            for (i = start; i < end; i++) free(ini.lines[i]);
-            memmove(ini.lines + start, ini.lines + end, (ini.count - end) * sizeof(char *));
-            ini.count -= end - start;
-        }
+    at = start >= 0 ? find_key(&ini, start, end, key) : -1;
+    snprintf(line, sizeof line, "%s=%s", key, value);
+    if (at >= 0) {
+        free(ini.lines[at]);
+        ini.lines[at] = strdup(line);
     } else {
-        at = start >= 0 ? find_key(&ini, start, end, key) : -1;
-        if (!value) {
-            if (at >= 0) {
-                free(ini.lines[at]);
-                memmove(ini.lines + at, ini.lines + at + 1, (ini.count - at - 1) * sizeof(char *));
-                ini.count--;
-            }
-        } else {
+        ini.lines = realloc(ini.lines, (ini.count + 2) * sizeof(char *));
+        if (start < 0) {
+            snprintf(line, sizeof line, "[%s]", section);
+            ini.lines[ini.count++] = strdup(line);
             snprintf(line, sizeof line, "%s=%s", key, value);
-            if (at >= 0) {
-                free(ini.lines[at]);
-                ini.lines[at] = strdup(line);
-            } else {
-                ini.lines = realloc(ini.lines, (ini.count + 2) * sizeof(char *));
-                if (start < 0) {
-                    snprintf(line, sizeof line, "[%s]", section);
-                    ini.lines[ini.count++] = strdup(line);
-                    snprintf(line, sizeof line, "%s=%s", key, value);
-                    end = ini.count;
-                }
-                /* A new key goes after the section's last key line, before any blank lines. */
-                while (end > 0 && end > start + 1 && *trim(ini.lines[end - 1]) == '\0') end--;
-                memmove(ini.lines + end + 1, ini.lines + end, (ini.count - end) * sizeof(char *));
-                ini.lines[end] = strdup(line);
-                ini.count++;
-            }
+            end = ini.count;
         }
+        /* A new key goes after the section's last key line, before any blank lines. */
+        while (end > 0 && end > start + 1 && *trim(ini.lines[end - 1]) == '\0') end--;
+        memmove(ini.lines + end + 1, ini.lines + end, (ini.count - end) * sizeof(char *));
+        ini.lines[end] = strdup(line);
+        ini.count++;
     }
     ok = ini_save(path, &ini);
     ini_free(&ini);
