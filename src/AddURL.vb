@@ -32,6 +32,7 @@ Public Class AddURL
             End With
         Else
             MsgBox("Error: Invalid URL supplied. Please re-check the URL", MsgBoxStyle.Exclamation, "Error")
+            Exit Sub
         End If
 
         Dim infoLabel As Label = MyMainForm.StatusLabel

@@ -14,10 +14,10 @@ Partial Public Class MyMainForm
         Try
             ' One Try covers all four reads, so the first value that fails to convert skips the
             ' remaining settings, while those already applied stay set.
-            RadiozSettings.BringToFrontToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Bring to front", "False"))
-            RadiozSettings.RadiozToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Starts minimized", "False"))
-            RadiozSettings.ChangeVolumeAccoridingToToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Adjust volume automatically", "False"))
-            RadiozSettings.ShowEqualizerToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Show equalizer", "False"))
+            RadiozSettings.BringToFrontToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Bring to front", "0"))
+            RadiozSettings.RadiozToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Starts minimized", "0"))
+            RadiozSettings.ChangeVolumeAccoridingToToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Adjust volume automatically", "0"))
+            RadiozSettings.ShowEqualizerToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Show equalizer", "0"))
         Catch ex As Exception
         End Try
         Me.Size = New Point(445, 311)

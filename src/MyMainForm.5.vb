@@ -59,8 +59,7 @@ Partial Public Class MyMainForm
     ''SAVE PLAYLIST
     Private Sub SaveListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PauseMenuItem.Click
         Try
-            ' False overwrites any earlier file. Write errors are caught below and dropped without
-            ' a message.
+            ' False overwrites any earlier file. Write errors are caught below and shown.
             Using writer As New StreamWriter(Application.StartupPath & "\StLoaDR.tXt", False)
                 For Each itm As String In Me.LogList.Items
                     writer.WriteLine(itm)
@@ -68,7 +67,7 @@ Partial Public Class MyMainForm
                 writer.Close()
             End Using
         Catch ex As Exception
-
+            MsgBox("== ERROR ==" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Error while saving")
         End Try
 
     End Sub
@@ -125,8 +124,10 @@ Partial Public Class MyMainForm
             testBox.Text = Contents
             For Each text As String In testBox.Lines
                 Dim stationParts() As String
-                ' Each line needs at least four "|" separated parts. A shorter line, such as an
-                ' empty one, throws and silently stops the import, leaving the rows added so far.
+                ' Each line needs at least four "|" separated parts. Empty lines are skipped; a
+                ' shorter line throws and stops the import with a message, leaving the rows added
+                ' so far.
+                If text = "" Then Continue For
                 stationParts = text.Split("|"c)
                 Dim name As String = stationParts(0)
                 Dim station As String = stationParts(1)
@@ -143,7 +144,7 @@ Partial Public Class MyMainForm
                 Me.GetAboutMenuItem().Enabled = True
             Next
         Catch ex As Exception
-
+            MsgBox("== ERROR ==" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Error while loading")
         End Try
     End Sub
     ''OPEN SETTINGS 

@@ -48,10 +48,14 @@ Public Class RadiozSettings
             If AutoStartCheckBox.Checked = True Then
                 ' Writing under LocalMachine needs administrator rights. A failure lands in the
                 ' Catch and shows its message.
-                My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
+                Using runKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+                    runKey.SetValue(Application.ProductName, Application.ExecutablePath)
+                End Using
             Else
                 ' DeleteValue throws if the value is absent, which is also caught below.
-                My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName)
+                Using runKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+                    runKey.DeleteValue(Application.ProductName)
+                End Using
             End If
             ' Reached only if the registry call above succeeded. CheckState converts to its
             ' number, so Checked is stored as "1" and Unchecked as "0".

@@ -18,9 +18,7 @@ Public Module JobTests
     End Sub
 
     Public Sub Job01_StartsMinimizedWhenItsSettingsSaySo()
-        ' The first key that is missing makes CInt fail on its default "False", so the file holds
-        ' the key read before the one tested.
-        File.WriteAllText(ProgramFile("mySettings.ini"), "[Main Window]" & vbCrLf & "Bring to front=0" & vbCrLf & "Starts minimized=1" & vbCrLf)
+        File.WriteAllText(ProgramFile("mySettings.ini"), "[Main Window]" & vbCrLf & "Starts minimized=1" & vbCrLf)
         Try
             Using second As New Radioz.MyMainForm()
                 ' Without a window manager (Xvfb) X keeps the window as it is, so the state is read
@@ -110,6 +108,17 @@ Public Module JobTests
         Window.StopMenuItem.PerformClick()
         Equal("One|Two", String.Join("|", Window.LogList.Items.Cast(Of String)()), "opened")
         Equal("Links: 2 (Loaded)", Window.HistoryTab.Text, "tab")
+    End Sub
+
+    Public Sub Job07_SaveAsThatCannotWriteSaysSo()
+        Window.LogList.Items.Clear()
+        Window.LogList.Items.Add("One")
+        Dim notice As Form
+        Using locked As New FileStream(ProgramFile("StLoaDR.tXt"), FileMode.Create, FileAccess.Write, FileShare.None)
+            notice = Answer(AddressOf Window.PauseMenuItem.PerformClick)
+        End Using
+        Check(notice IsNot Nothing, "a locked playlist file is reported")
+        Equal("Error while saving", notice.Text, "title")
     End Sub
 
     Public Sub Job07_OpenWithoutAPlaylistSaysSo()
