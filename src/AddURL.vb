@@ -3,7 +3,7 @@ Public Class AddURL
         CategoryBox.SelectedItem = "Genre..."
         ItemsListBox.SelectedItem = "Unknown"
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
+    Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         ' And binds tighter than OrElse, so only http .pls, https .pls and http .m3u addresses
         ' pass.
         If UrlTextBox.Text.StartsWith("http://") And UrlTextBox.Text.EndsWith(".pls") OrElse UrlTextBox.Text.StartsWith("https://") And UrlTextBox.Text.EndsWith(".pls") OrElse UrlTextBox.Text.StartsWith("http://") And UrlTextBox.Text.EndsWith(".m3u") Then
@@ -37,9 +37,9 @@ Public Class AddURL
 
         Dim infoLabel As Label = MyMainForm.StatusLabel
         infoLabel.Text = "Stations: " & MyMainForm.StationList.Items.Count & " )"
-        MyMainForm.FileExitMenuItem.Enabled = True
+        MyMainForm.ExportStationsMenuItem.Enabled = True
     End Sub
-    Private Sub TextBox1_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UrlTextBox.TextChanged
+    Private Sub UrlTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UrlTextBox.TextChanged
         ' An empty string equals Nothing here, so Add stays disabled until both boxes hold text.
         If UrlTextBox.Text = Nothing Then
             AddButton.Enabled = False
@@ -50,7 +50,7 @@ Public Class AddURL
         End If
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameTextBox.TextChanged
+    Private Sub NameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameTextBox.TextChanged
         If UrlTextBox.Text = Nothing Then
             AddButton.Enabled = False
         ElseIf NameTextBox.Text = Nothing Then

@@ -1,9 +1,9 @@
 Partial Class MyMainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents OpenMenuItem2 As System.Windows.Forms.MenuItem
-    Friend WithEvents OpenMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents TrayContextMenu As System.Windows.Forms.ContextMenu
+    Friend WithEvents AddToFavoritesMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FileSettingsMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents TreeContextMenu As System.Windows.Forms.ContextMenu
     Friend WithEvents ExitMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents SettingsMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSeparator As Separator
@@ -30,11 +30,11 @@ Partial Class MyMainForm
     Friend WithEvents MainTabs As System.Windows.Forms.TabControl
     Friend WithEvents MainMenuBar As System.Windows.Forms.MainMenu
     Friend WithEvents ListContextMenu As System.Windows.Forms.ContextMenu
-    Friend WithEvents RemoveMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents AboutMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents HelpMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents FavoriteMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents ExportMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FavoritesPlayMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FavoritesAddMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FavoritesRemoveSelectedMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FavoritesRemoveUnselectedMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MuteMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents SearchLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
     Private _components As System.ComponentModel.IContainer

@@ -144,41 +144,41 @@ Partial Class MyMainForm
 		Dim TreeNode134 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("", New System.Windows.Forms.TreeNode() {TreeNode130, TreeNode131, TreeNode132, TreeNode133})
 		Me.MainMenuBar = New System.Windows.Forms.MainMenu(Me._components)
 		Me.FileMenuItem = New System.Windows.Forms.MenuItem
-		Me.StopMenuItem = New System.Windows.Forms.MenuItem
-		Me.OpenMenuItem = New System.Windows.Forms.MenuItem
-		Me.OpenMenuItem2 = New System.Windows.Forms.MenuItem
-		Me.PauseMenuItem = New System.Windows.Forms.MenuItem
+		Me.LoadListMenuItem = New System.Windows.Forms.MenuItem
+		Me.FileSettingsMenuItem = New System.Windows.Forms.MenuItem
+		Me.AddToFavoritesMenuItem = New System.Windows.Forms.MenuItem
+		Me.SaveListMenuItem = New System.Windows.Forms.MenuItem
+		Me.ExportStationsMenuItem = New System.Windows.Forms.MenuItem
+		Me.FileDeleteMenuItem = New System.Windows.Forms.MenuItem
+		Me.ImportStationsMenuItem = New System.Windows.Forms.MenuItem
 		Me.FileExitMenuItem = New System.Windows.Forms.MenuItem
-		Me.OptionsMenuItem = New System.Windows.Forms.MenuItem
-		Me.FileAboutMenuItem = New System.Windows.Forms.MenuItem
-		Me.AddMenuItem = New System.Windows.Forms.MenuItem
 		Me.FileRemoveMenuItem = New System.Windows.Forms.MenuItem
-		Me.EditMenuItem = New System.Windows.Forms.MenuItem
-		Me.ImportMenuItem = New System.Windows.Forms.MenuItem
-		Me.ExportMenuItem = New System.Windows.Forms.MenuItem
-		Me.RefreshMenuItem = New System.Windows.Forms.MenuItem
+		Me.SupportLinkMenuItem = New System.Windows.Forms.MenuItem
+		Me.FormsMenuItem = New System.Windows.Forms.MenuItem
 		Me.MuteMenuItem = New System.Windows.Forms.MenuItem
+		Me.HomepageLinkMenuItem = New System.Windows.Forms.MenuItem
+		Me.ForumLinkMenuItem = New System.Windows.Forms.MenuItem
 		Me.VolumeMenuItem = New System.Windows.Forms.MenuItem
-		Me.FileHelpMenuItem = New System.Windows.Forms.MenuItem
-		Me.HideMenuItem = New System.Windows.Forms.MenuItem
-		Me.ShowMenuItem = New System.Windows.Forms.MenuItem
+		Me.ExitApplicationMenuItem = New System.Windows.Forms.MenuItem
+		Me.FileClearMenuItem = New System.Windows.Forms.MenuItem
+		Me.FileAddUrlMenuItem = New System.Windows.Forms.MenuItem
 		Me.PlayMenuItem = New System.Windows.Forms.MenuItem
 		Me.MinimizeMenuItem = New System.Windows.Forms.MenuItem
 		Me.PlaySettingsMenuItem = New System.Windows.Forms.MenuItem
-		Me.StationMenuItem = New System.Windows.Forms.MenuItem
-		Me.RecordMenuItem = New System.Windows.Forms.MenuItem
-		Me.NextMenuItem = New System.Windows.Forms.MenuItem
-		Me.PreviousMenuItem = New System.Windows.Forms.MenuItem
-		Me.FavoritesMenuItem = New System.Windows.Forms.MenuItem
+		Me.HelpMenuItem = New System.Windows.Forms.MenuItem
+		Me.AboutMenuItem = New System.Windows.Forms.MenuItem
+		Me.VolumeUpMenuItem = New System.Windows.Forms.MenuItem
+		Me.VolumeDownMenuItem = New System.Windows.Forms.MenuItem
+		Me.CreditsMenuItem = New System.Windows.Forms.MenuItem
 		Me.StatusBar = New System.Windows.Forms.StatusStrip
 		Me.StatusStripLabel = New System.Windows.Forms.ToolStripStatusLabel
 		Me.ProgressLabel = New System.Windows.Forms.ToolStripStatusLabel
-		Me.VersionLabel = New System.Windows.Forms.ToolStripStatusLabel
+		Me.SelectionLabel = New System.Windows.Forms.ToolStripStatusLabel
 		Me.TrayIcon = New System.Windows.Forms.NotifyIcon(Me._components)
 		Me.SaveFileDialog = New System.Windows.Forms.SaveFileDialog
 		Me.OpenFileDialog = New System.Windows.Forms.OpenFileDialog
 		Me.ImageList = New System.Windows.Forms.ImageList(Me._components)
-		Me.TrayContextMenu = New System.Windows.Forms.ContextMenu
+		Me.TreeContextMenu = New System.Windows.Forms.ContextMenu
 		Me.ExitMenuItem = New System.Windows.Forms.MenuItem
 		Me.SettingsMenuItem = New System.Windows.Forms.MenuItem
 		Me.StationsTab = New System.Windows.Forms.TabPage
@@ -203,17 +203,17 @@ Partial Class MyMainForm
 		Me.PreviewBrowser = New System.Windows.Forms.WebBrowser
 		Me.MainTabs = New System.Windows.Forms.TabControl
 		Me.ListContextMenu = New System.Windows.Forms.ContextMenu
-		Me.RemoveMenuItem = New System.Windows.Forms.MenuItem
-		Me.AboutMenuItem = New System.Windows.Forms.MenuItem
-		Me.HelpMenuItem = New System.Windows.Forms.MenuItem
-		Me.FavoriteMenuItem = New System.Windows.Forms.MenuItem
-		Me.FirstMenuItem = New System.Windows.Forms.MenuItem
+		Me.FavoritesPlayMenuItem = New System.Windows.Forms.MenuItem
+		Me.FavoritesAddMenuItem = New System.Windows.Forms.MenuItem
+		Me.FavoritesRemoveSelectedMenuItem = New System.Windows.Forms.MenuItem
+		Me.FavoritesRemoveUnselectedMenuItem = New System.Windows.Forms.MenuItem
+		Me.FavoritesClearMenuItem = New System.Windows.Forms.MenuItem
 		Me.PopupContextMenu = New System.Windows.Forms.ContextMenu
-		Me.SecondMenuItem = New System.Windows.Forms.MenuItem
-		Me.ThirdMenuItem = New System.Windows.Forms.MenuItem
-		Me.FourthMenuItem = New System.Windows.Forms.MenuItem
-		Me.FifthMenuItem = New System.Windows.Forms.MenuItem
-		Me.SixthMenuItem = New System.Windows.Forms.MenuItem
+		Me.StationsRemoveSelectedMenuItem = New System.Windows.Forms.MenuItem
+		Me.StationsRemoveUnselectedMenuItem = New System.Windows.Forms.MenuItem
+		Me.StationsClearMenuItem = New System.Windows.Forms.MenuItem
+		Me.StationsOpenMenuItem = New System.Windows.Forms.MenuItem
+		Me.StationsAddMenuItem = New System.Windows.Forms.MenuItem
 		Me.PlayButton = New ActionButton
 		Me.MenuSeparator = New Separator
 		Me.StatusBar.SuspendLayout()
@@ -236,86 +236,86 @@ Partial Class MyMainForm
 		'FileMenuItem
 		'
 		Me.FileMenuItem.Index = 0
-		Me.FileMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.StopMenuItem, Me.OpenMenuItem2, Me.OpenMenuItem, Me.PauseMenuItem, Me.FileExitMenuItem, Me.OptionsMenuItem, Me.FileAboutMenuItem, Me.AddMenuItem, Me.FileRemoveMenuItem, Me.EditMenuItem, Me.ImportMenuItem, Me.FileHelpMenuItem, Me.HideMenuItem, Me.ShowMenuItem})
+		Me.FileMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.LoadListMenuItem, Me.AddToFavoritesMenuItem, Me.FileSettingsMenuItem, Me.SaveListMenuItem, Me.ExportStationsMenuItem, Me.FileDeleteMenuItem, Me.ImportStationsMenuItem, Me.FileExitMenuItem, Me.FileRemoveMenuItem, Me.SupportLinkMenuItem, Me.FormsMenuItem, Me.ExitApplicationMenuItem, Me.FileClearMenuItem, Me.FileAddUrlMenuItem})
 		Me.FileMenuItem.Text = "File"
 		'
-		'StopMenuItem
+		'LoadListMenuItem
 		'
-		Me.StopMenuItem.Index = 0
-		Me.StopMenuItem.Text = "Open"
+		Me.LoadListMenuItem.Index = 0
+		Me.LoadListMenuItem.Text = "Open"
 		'
-		'OpenMenuItem2
+		'AddToFavoritesMenuItem
 		'
-		Me.OpenMenuItem2.Enabled = False
-		Me.OpenMenuItem2.Index = 1
-		Me.OpenMenuItem2.Shortcut = System.Windows.Forms.Shortcut.CtrlD
-		Me.OpenMenuItem2.Text = "Add to Favorites"
+		Me.AddToFavoritesMenuItem.Enabled = False
+		Me.AddToFavoritesMenuItem.Index = 1
+		Me.AddToFavoritesMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlD
+		Me.AddToFavoritesMenuItem.Text = "Add to Favorites"
 		'
-		'OpenMenuItem
+		'FileSettingsMenuItem
 		'
-		Me.OpenMenuItem.Index = 2
-		Me.OpenMenuItem.Text = "Change"
+		Me.FileSettingsMenuItem.Index = 2
+		Me.FileSettingsMenuItem.Text = "Change"
 		'
-		'PauseMenuItem
+		'SaveListMenuItem
 		'
-		Me.PauseMenuItem.Index = 3
-		Me.PauseMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlS
-		Me.PauseMenuItem.Text = "Save as"
+		Me.SaveListMenuItem.Index = 3
+		Me.SaveListMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlS
+		Me.SaveListMenuItem.Text = "Save as"
+		'
+		'ExportStationsMenuItem
+		'
+		Me.ExportStationsMenuItem.Index = 4
+		Me.ExportStationsMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlL
+		Me.ExportStationsMenuItem.Text = "Save playlist"
+		'
+		'FileDeleteMenuItem
+		'
+		Me.FileDeleteMenuItem.Index = 5
+		Me.FileDeleteMenuItem.Text = "Delete"
+		'
+		'ImportStationsMenuItem
+		'
+		Me.ImportStationsMenuItem.Index = 6
+		Me.ImportStationsMenuItem.Text = "Refresh"
 		'
 		'FileExitMenuItem
 		'
-		Me.FileExitMenuItem.Index = 4
-		Me.FileExitMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlL
-		Me.FileExitMenuItem.Text = "Save playlist"
-		'
-		'OptionsMenuItem
-		'
-		Me.OptionsMenuItem.Index = 5
-		Me.OptionsMenuItem.Text = "Delete"
-		'
-		'FileAboutMenuItem
-		'
-		Me.FileAboutMenuItem.Index = 6
-		Me.FileAboutMenuItem.Text = "Refresh"
-		'
-		'AddMenuItem
-		'
-		Me.AddMenuItem.Index = 7
-		Me.AddMenuItem.Text = "Exit"
+		Me.FileExitMenuItem.Index = 7
+		Me.FileExitMenuItem.Text = "Exit"
 		'
 		'FileRemoveMenuItem
 		'
 		Me.FileRemoveMenuItem.Index = 8
 		Me.FileRemoveMenuItem.Text = ""
 		'
-		'EditMenuItem
+		'SupportLinkMenuItem
 		'
-		Me.EditMenuItem.Index = 9
-		Me.EditMenuItem.Shortcut = System.Windows.Forms.Shortcut.F11
-		Me.EditMenuItem.Text = "Quit and go to Downloads"
+		Me.SupportLinkMenuItem.Index = 9
+		Me.SupportLinkMenuItem.Shortcut = System.Windows.Forms.Shortcut.F11
+		Me.SupportLinkMenuItem.Text = "Quit and go to Downloads"
 		'
-		'ImportMenuItem
+		'FormsMenuItem
 		'
-		Me.ImportMenuItem.Index = 10
-		Me.ImportMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ExportMenuItem, Me.RefreshMenuItem, Me.MuteMenuItem, Me.VolumeMenuItem})
-		Me.ImportMenuItem.Text = "Forms"
-		'
-		'ExportMenuItem
-		'
-		Me.ExportMenuItem.Index = 0
-		Me.ExportMenuItem.Shortcut = System.Windows.Forms.Shortcut.F7
-		Me.ExportMenuItem.Text = "Dark Mode"
-		'
-		'RefreshMenuItem
-		'
-		Me.RefreshMenuItem.Index = 1
-		Me.RefreshMenuItem.Text = "Explorer"
+		Me.FormsMenuItem.Index = 10
+		Me.FormsMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MuteMenuItem, Me.HomepageLinkMenuItem, Me.ForumLinkMenuItem, Me.VolumeMenuItem})
+		Me.FormsMenuItem.Text = "Forms"
 		'
 		'MuteMenuItem
 		'
-		Me.MuteMenuItem.Index = 2
-		Me.MuteMenuItem.Shortcut = System.Windows.Forms.Shortcut.F9
-		Me.MuteMenuItem.Text = "Networks"
+		Me.MuteMenuItem.Index = 0
+		Me.MuteMenuItem.Shortcut = System.Windows.Forms.Shortcut.F7
+		Me.MuteMenuItem.Text = "Dark Mode"
+		'
+		'HomepageLinkMenuItem
+		'
+		Me.HomepageLinkMenuItem.Index = 1
+		Me.HomepageLinkMenuItem.Text = "Explorer"
+		'
+		'ForumLinkMenuItem
+		'
+		Me.ForumLinkMenuItem.Index = 2
+		Me.ForumLinkMenuItem.Shortcut = System.Windows.Forms.Shortcut.F9
+		Me.ForumLinkMenuItem.Text = "Networks"
 		'
 		'VolumeMenuItem
 		'
@@ -323,26 +323,26 @@ Partial Class MyMainForm
 		Me.VolumeMenuItem.Shortcut = System.Windows.Forms.Shortcut.F8
 		Me.VolumeMenuItem.Text = "Users"
 		'
-		'FileHelpMenuItem
+		'ExitApplicationMenuItem
 		'
-		Me.FileHelpMenuItem.Index = 11
-		Me.FileHelpMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlM
-		Me.FileHelpMenuItem.Text = "Exit!"
+		Me.ExitApplicationMenuItem.Index = 11
+		Me.ExitApplicationMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlM
+		Me.ExitApplicationMenuItem.Text = "Exit!"
 		'
-		'HideMenuItem
+		'FileClearMenuItem
 		'
-		Me.HideMenuItem.Index = 12
-		Me.HideMenuItem.Text = ""
+		Me.FileClearMenuItem.Index = 12
+		Me.FileClearMenuItem.Text = ""
 		'
-		'ShowMenuItem
+		'FileAddUrlMenuItem
 		'
-		Me.ShowMenuItem.Index = 13
-		Me.ShowMenuItem.Text = ""
+		Me.FileAddUrlMenuItem.Index = 13
+		Me.FileAddUrlMenuItem.Text = ""
 		'
 		'PlayMenuItem
 		'
 		Me.PlayMenuItem.Index = 1
-		Me.PlayMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MinimizeMenuItem, Me.PlaySettingsMenuItem, Me.StationMenuItem, Me.RecordMenuItem, Me.NextMenuItem, Me.PreviousMenuItem, Me.FavoritesMenuItem})
+		Me.PlayMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MinimizeMenuItem, Me.PlaySettingsMenuItem, Me.HelpMenuItem, Me.AboutMenuItem, Me.VolumeUpMenuItem, Me.VolumeDownMenuItem, Me.CreditsMenuItem})
 		Me.PlayMenuItem.Text = ""
 		'
 		'MinimizeMenuItem
@@ -355,35 +355,35 @@ Partial Class MyMainForm
 		Me.PlaySettingsMenuItem.Index = 1
 		Me.PlaySettingsMenuItem.Text = ""
 		'
-		'StationMenuItem
+		'HelpMenuItem
 		'
-		Me.StationMenuItem.Index = 2
-		Me.StationMenuItem.Text = ""
+		Me.HelpMenuItem.Index = 2
+		Me.HelpMenuItem.Text = ""
 		'
-		'RecordMenuItem
+		'AboutMenuItem
 		'
-		Me.RecordMenuItem.Index = 3
-		Me.RecordMenuItem.Text = ""
+		Me.AboutMenuItem.Index = 3
+		Me.AboutMenuItem.Text = ""
 		'
-		'NextMenuItem
+		'VolumeUpMenuItem
 		'
-		Me.NextMenuItem.Index = 4
-		Me.NextMenuItem.Text = ""
+		Me.VolumeUpMenuItem.Index = 4
+		Me.VolumeUpMenuItem.Text = ""
 		'
-		'PreviousMenuItem
+		'VolumeDownMenuItem
 		'
-		Me.PreviousMenuItem.Index = 5
-		Me.PreviousMenuItem.Text = ""
+		Me.VolumeDownMenuItem.Index = 5
+		Me.VolumeDownMenuItem.Text = ""
 		'
-		'FavoritesMenuItem
+		'CreditsMenuItem
 		'
-		Me.FavoritesMenuItem.Index = 6
-		Me.FavoritesMenuItem.Text = ""
+		Me.CreditsMenuItem.Index = 6
+		Me.CreditsMenuItem.Text = ""
 		'
 		'StatusBar
 		'
 		Me.StatusBar.GripStyle = System.Windows.Forms.ToolStripGripStyle.Visible
-		Me.StatusBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusStripLabel, Me.ProgressLabel, Me.VersionLabel})
+		Me.StatusBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StatusStripLabel, Me.ProgressLabel, Me.SelectionLabel})
 		Me.StatusBar.Location = New System.Drawing.Point(0, 250)
 		Me.StatusBar.Name = "StatusBar1"
 		Me.StatusBar.Size = New System.Drawing.Size(429, 22)
@@ -406,11 +406,11 @@ Partial Class MyMainForm
 		Me.ProgressLabel.Size = New System.Drawing.Size(10, 17)
 		Me.ProgressLabel.Text = "0"
 		'
-		'VersionLabel
+		'SelectionLabel
 		'
-		Me.VersionLabel.Name = "ToolStripStatusLabel3"
-		Me.VersionLabel.Size = New System.Drawing.Size(50, 17)
-		Me.VersionLabel.Text = "Online"
+		Me.SelectionLabel.Name = "ToolStripStatusLabel3"
+		Me.SelectionLabel.Size = New System.Drawing.Size(50, 17)
+		Me.SelectionLabel.Text = "Online"
 		'
 		'TrayIcon
 		'
@@ -442,9 +442,9 @@ Partial Class MyMainForm
 		Me.ImageList.Images.SetKeyName(9, "")
 		Me.ImageList.Images.SetKeyName(10, "ball.GIF")
 		'
-		'TrayContextMenu
+		'TreeContextMenu
 		'
-		Me.TrayContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ExitMenuItem, Me.SettingsMenuItem})
+		Me.TreeContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ExitMenuItem, Me.SettingsMenuItem})
 		'
 		'ExitMenuItem
 		'
@@ -990,71 +990,71 @@ Partial Class MyMainForm
 		'
 		'ListContextMenu
 		'
-		Me.ListContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.RemoveMenuItem, Me.AboutMenuItem, Me.HelpMenuItem, Me.FavoriteMenuItem, Me.FirstMenuItem})
+		Me.ListContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.FavoritesPlayMenuItem, Me.FavoritesAddMenuItem, Me.FavoritesRemoveSelectedMenuItem, Me.FavoritesRemoveUnselectedMenuItem, Me.FavoritesClearMenuItem})
 		'
-		'RemoveMenuItem
+		'FavoritesPlayMenuItem
 		'
-		Me.RemoveMenuItem.Enabled = False
-		Me.RemoveMenuItem.Index = 0
-		Me.RemoveMenuItem.Text = "Refresh the List"
+		Me.FavoritesPlayMenuItem.Enabled = False
+		Me.FavoritesPlayMenuItem.Index = 0
+		Me.FavoritesPlayMenuItem.Text = "Refresh the List"
 		'
-		'AboutMenuItem
+		'FavoritesAddMenuItem
 		'
-		Me.AboutMenuItem.Index = 1
-		Me.AboutMenuItem.Text = "Add to Radioz Online"
+		Me.FavoritesAddMenuItem.Index = 1
+		Me.FavoritesAddMenuItem.Text = "Add to Radioz Online"
 		'
-		'HelpMenuItem
+		'FavoritesRemoveSelectedMenuItem
 		'
-		Me.HelpMenuItem.Enabled = False
-		Me.HelpMenuItem.Index = 2
-		Me.HelpMenuItem.Shortcut = System.Windows.Forms.Shortcut.Del
-		Me.HelpMenuItem.Text = "Whats Play All Stations"
+		Me.FavoritesRemoveSelectedMenuItem.Enabled = False
+		Me.FavoritesRemoveSelectedMenuItem.Index = 2
+		Me.FavoritesRemoveSelectedMenuItem.Shortcut = System.Windows.Forms.Shortcut.Del
+		Me.FavoritesRemoveSelectedMenuItem.Text = "Whats Play All Stations"
 		'
-		'FavoriteMenuItem
+		'FavoritesRemoveUnselectedMenuItem
 		'
-		Me.FavoriteMenuItem.Enabled = False
-		Me.FavoriteMenuItem.Index = 3
-		Me.FavoriteMenuItem.Text = "Copy Current Page Url to Clipboard"
+		Me.FavoritesRemoveUnselectedMenuItem.Enabled = False
+		Me.FavoritesRemoveUnselectedMenuItem.Index = 3
+		Me.FavoritesRemoveUnselectedMenuItem.Text = "Copy Current Page Url to Clipboard"
 		'
-		'FirstMenuItem
+		'FavoritesClearMenuItem
 		'
-		Me.FirstMenuItem.Enabled = False
-		Me.FirstMenuItem.Index = 4
-		Me.FirstMenuItem.Text = "Close Song playing"
+		Me.FavoritesClearMenuItem.Enabled = False
+		Me.FavoritesClearMenuItem.Index = 4
+		Me.FavoritesClearMenuItem.Text = "Close Song playing"
 		'
 		'PopupContextMenu
 		'
-		Me.PopupContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.FifthMenuItem, Me.SixthMenuItem, Me.SecondMenuItem, Me.ThirdMenuItem, Me.FourthMenuItem})
+		Me.PopupContextMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.StationsOpenMenuItem, Me.StationsAddMenuItem, Me.StationsRemoveSelectedMenuItem, Me.StationsRemoveUnselectedMenuItem, Me.StationsClearMenuItem})
 		'
-		'SecondMenuItem
+		'StationsRemoveSelectedMenuItem
 		'
-		Me.SecondMenuItem.Enabled = False
-		Me.SecondMenuItem.Index = 2
-		Me.SecondMenuItem.Shortcut = System.Windows.Forms.Shortcut.Del
-		Me.SecondMenuItem.Text = "Play All Zorz"
+		Me.StationsRemoveSelectedMenuItem.Enabled = False
+		Me.StationsRemoveSelectedMenuItem.Index = 2
+		Me.StationsRemoveSelectedMenuItem.Shortcut = System.Windows.Forms.Shortcut.Del
+		Me.StationsRemoveSelectedMenuItem.Text = "Play All Zorz"
 		'
-		'ThirdMenuItem
+		'StationsRemoveUnselectedMenuItem
 		'
-		Me.ThirdMenuItem.Enabled = False
-		Me.ThirdMenuItem.Index = 3
-		Me.ThirdMenuItem.Text = "Close Song playing"
+		Me.StationsRemoveUnselectedMenuItem.Enabled = False
+		Me.StationsRemoveUnselectedMenuItem.Index = 3
+		Me.StationsRemoveUnselectedMenuItem.Text = "Close Song playing"
 		'
-		'FourthMenuItem
+		'StationsClearMenuItem
 		'
-		Me.FourthMenuItem.Enabled = False
-		Me.FourthMenuItem.Index = 4
-		Me.FourthMenuItem.Text = ""
+		Me.StationsClearMenuItem.Enabled = False
+		Me.StationsClearMenuItem.Index = 4
+		Me.StationsClearMenuItem.Text = ""
 		'
-		'FifthMenuItem
+		'StationsOpenMenuItem
 		'
-		Me.FifthMenuItem.Enabled = False
-		Me.FifthMenuItem.Index = 0
-		Me.FifthMenuItem.Text = "Add to Zorz"
+		Me.StationsOpenMenuItem.Enabled = False
+		Me.StationsOpenMenuItem.Index = 0
+		Me.StationsOpenMenuItem.Text = "Add to Zorz"
 		'
-		'SixthMenuItem
+		'StationsAddMenuItem
 		'
-		Me.SixthMenuItem.Index = 1
-		Me.SixthMenuItem.Text = "Add to Favorites"
+		Me.StationsAddMenuItem.Index = 1
+		Me.StationsAddMenuItem.Text = "Add to Favorites"
 		'
 		'PlayButton
 		'

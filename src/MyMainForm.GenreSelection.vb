@@ -13,7 +13,7 @@ Partial Public Class MyMainForm
 	Private Sub TreeViewAfterSelect(ByVal e As Object, ByVal o As System.Windows.Forms.TreeViewEventArgs) Handles GenreTree.AfterSelect
 		' The label shows one fixed resource prefix followed by the node text. It is set before
 		' any matching, so it updates even for nodes that match nothing below.
-		GetVersionLabel().Text = AppText.TextResources.GetText(15328) & GenreTree().SelectedNode.Text
+		GetSelectionLabel().Text = AppText.TextResources.GetText(15328) & GenreTree().SelectedNode.Text
 	
 		' Each block compares the node text with the text of one resource id and, on a match,
 		' shows the text of a second id in the info box. These 115 checks are separate If blocks,
@@ -599,169 +599,169 @@ Partial Public Class MyMainForm
 		' The description checks above do not affect what happens here, so a text can both receive
 		' a description and be treated as a category. This part is one If/ElseIf chain, so exactly
 		' one branch runs. Each of the 23 category texts disables the same four controls, the
-		' Settings and Exit menu items included. Any other text falls through to the Else.
+		' tree menu's two items included. Any other text falls through to the Else.
 		If GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44680) Then
 
 			' Every category branch sets the same four controls to False. No earlier state is
 			' saved, so the only way back to enabled is a later selection that reaches the Else.
-			' Example: picking a category disables Settings, Add to Favorites, Exit and Play; picking a
+			' Example: picking a category disables the tree menu, Add to Favorites and Play; picking a
 			' station next enables all four again.
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44712) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44734) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44748) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44762) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44784) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44802) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44820) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44844) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44856) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44868) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44882) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44896) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44918) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44938) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44954) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44968) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(44986) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45000) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45014) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45030) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45054) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
 		ElseIf GenreTree().SelectedNode.Text = AppText.TextResources.GetText(45082) Then
 
 			SettingsMenuItem().Enabled = False
-			OpenMenuItem2().Enabled = False
+			AddToFavoritesMenuItem().Enabled = False
 			ExitMenuItem().Enabled = False
 			PlayButton().Enabled = False
 
@@ -771,7 +771,7 @@ Partial Public Class MyMainForm
 			' category must be added as another ElseIf branch, or selecting it will leave all four
 			' controls enabled.
 			SettingsMenuItem().Enabled = True
-			OpenMenuItem2().Enabled = True
+			AddToFavoritesMenuItem().Enabled = True
 			ExitMenuItem().Enabled = True
 			PlayButton().Enabled = True
 		End If

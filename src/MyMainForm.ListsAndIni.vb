@@ -14,15 +14,15 @@ Partial Public Class MyMainForm
 
         ' All four favourites menu items follow whether a log entry is selected.
         If LogList.SelectedItem = Nothing Then
-            RemoveMenuItem.Enabled = False
-            HelpMenuItem.Enabled = False
-            FavoriteMenuItem.Enabled = False
-            FirstMenuItem.Enabled = False
+            FavoritesPlayMenuItem.Enabled = False
+            FavoritesRemoveSelectedMenuItem.Enabled = False
+            FavoritesRemoveUnselectedMenuItem.Enabled = False
+            FavoritesClearMenuItem.Enabled = False
         Else
-            RemoveMenuItem.Enabled = True
-            HelpMenuItem.Enabled = True
-            FavoriteMenuItem.Enabled = True
-            FirstMenuItem.Enabled = True
+            FavoritesPlayMenuItem.Enabled = True
+            FavoritesRemoveSelectedMenuItem.Enabled = True
+            FavoritesRemoveUnselectedMenuItem.Enabled = True
+            FavoritesClearMenuItem.Enabled = True
         End If
 
     End Sub
@@ -41,22 +41,22 @@ Partial Public Class MyMainForm
         ByVal e As System.EventArgs) Handles StationList.SelectedIndexChanged
 
         If StationList.SelectedItems.Count = 0 Then
-            GetSecondMenuItem.Enabled = False
-            GetThirdMenuItem.Enabled = False
-            GetFourthMenuItem.Enabled = False
-            GetFifthMenuItem.Enabled = False
+            GetStationsRemoveSelectedMenuItem.Enabled = False
+            GetStationsRemoveUnselectedMenuItem.Enabled = False
+            GetStationsClearMenuItem.Enabled = False
+            GetStationsOpenMenuItem.Enabled = False
         Else
-            GetSecondMenuItem.Enabled = True
-            GetThirdMenuItem.Enabled = True
-            GetFourthMenuItem.Enabled = True
-            GetFifthMenuItem.Enabled = True
+            GetStationsRemoveSelectedMenuItem.Enabled = True
+            GetStationsRemoveUnselectedMenuItem.Enabled = True
+            GetStationsClearMenuItem.Enabled = True
+            GetStationsOpenMenuItem.Enabled = True
         End If
 
     End Sub
 
     Private Sub OnAddToFavoritesClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles OpenMenuItem2.Click
+        ByVal e As System.EventArgs) Handles AddToFavoritesMenuItem.Click
 
         Call AddToMyFavorites()
     End Sub
@@ -77,14 +77,14 @@ Partial Public Class MyMainForm
 
     Private Sub OnPlayFavoritesMenuClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles RemoveMenuItem.Click
+        ByVal e As System.EventArgs) Handles FavoritesPlayMenuItem.Click
 
         Call PlayFavorites()
     End Sub
 
     Private Sub RemoveSelectedFavorite ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles HelpMenuItem.Click
+        ByVal e As System.EventArgs) Handles FavoritesRemoveSelectedMenuItem.Click
 
         Try
             LogList.Items.Remove(LogList.SelectedItem)
@@ -99,7 +99,7 @@ Partial Public Class MyMainForm
 
     Private Sub RemoveUnselectedFavorites ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles FavoriteMenuItem.Click
+        ByVal e As System.EventArgs) Handles FavoritesRemoveUnselectedMenuItem.Click
         Dim i As Integer
 
         Try
@@ -122,7 +122,7 @@ Partial Public Class MyMainForm
 
     Private Sub ClearFavorites ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles FirstMenuItem.Click
+        ByVal e As System.EventArgs) Handles FavoritesClearMenuItem.Click
 
         LogList.Items.Clear()
 
@@ -131,17 +131,17 @@ Partial Public Class MyMainForm
                           ")"
 
         If LogList.Items.Count = 0 Then
-            RemoveMenuItem.Enabled = False
-            HelpMenuItem.Enabled = False
-            FavoriteMenuItem.Enabled = False
-            FirstMenuItem.Enabled = False
+            FavoritesPlayMenuItem.Enabled = False
+            FavoritesRemoveSelectedMenuItem.Enabled = False
+            FavoritesRemoveUnselectedMenuItem.Enabled = False
+            FavoritesClearMenuItem.Enabled = False
         End If
 
     End Sub
 
     Private Sub RemoveSelectedStations ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles SecondMenuItem.Click
+        ByVal e As System.EventArgs) Handles StationsRemoveSelectedMenuItem.Click
 
         ' Any exception is swallowed, and the tab count is then left unchanged.
         Try
@@ -159,7 +159,7 @@ Partial Public Class MyMainForm
 
     Private Sub RemoveUnselectedStations ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles ThirdMenuItem.Click
+        ByVal e As System.EventArgs) Handles StationsRemoveUnselectedMenuItem.Click
 
         Dim i As Integer
 
@@ -182,7 +182,7 @@ Partial Public Class MyMainForm
 
     Private Sub ClearStations ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles FourthMenuItem.Click
+        ByVal e As System.EventArgs) Handles StationsClearMenuItem.Click
 
         StationList.Items.Clear()
 
@@ -191,9 +191,9 @@ Partial Public Class MyMainForm
                            ")"
 
         If StationList.Items.Count = 0 Then
-            GetSecondMenuItem.Enabled = False
-            GetThirdMenuItem.Enabled = False
-            GetFourthMenuItem.Enabled = False
+            GetStationsRemoveSelectedMenuItem.Enabled = False
+            GetStationsRemoveUnselectedMenuItem.Enabled = False
+            GetStationsClearMenuItem.Enabled = False
         End If
 
     End Sub
@@ -267,7 +267,7 @@ Partial Public Class MyMainForm
 
     Private Sub OnNavigateMenuClick ( _
         ByVal sender As System.Object, _
-        ByVal e As System.EventArgs) Handles FifthMenuItem.Click
+        ByVal e As System.EventArgs) Handles StationsOpenMenuItem.Click
 
         PreviewBrowser.Navigate(StationList.SelectedItems(0).Text)
     End Sub

@@ -5,7 +5,7 @@ Partial Public Class MyMainForm
     Private Sub HandleLinkClicked(ByVal sender As Object, ByVal e As LinkClickedEventArgs) Handles InfoTextBox.LinkClicked
         Process.Start(e.LinkText)
     End Sub
-    Private Sub ExitApplication(ByVal sender As Object, ByVal e As EventArgs) Handles FileHelpMenuItem.Click
+    Private Sub ExitApplication(ByVal sender As Object, ByVal e As EventArgs) Handles ExitApplicationMenuItem.Click
         ' End stops the process without running closing events, so the tray icon is hidden first.
         GetTrayIcon().Visible = False
         End
@@ -15,8 +15,8 @@ Partial Public Class MyMainForm
             ' One Try covers all four reads, so the first value that fails to convert skips the
             ' remaining settings, while those already applied stay set.
             RadiozSettings.BringToFrontToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Bring to front", "0"))
-            RadiozSettings.RadiozToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Starts minimized", "0"))
-            RadiozSettings.ChangeVolumeAccoridingToToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Adjust volume automatically", "0"))
+            RadiozSettings.StartsMinimizedToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Starts minimized", "0"))
+            RadiozSettings.AdjustVolumeAutomaticallyToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Adjust volume automatically", "0"))
             RadiozSettings.ShowEqualizerToolStripMenuItem.CheckState = CInt(Me.INIRead(Application.StartupPath & "\mySettings.ini", "Main Window", "Show equalizer", "0"))
         Catch ex As Exception
         End Try
@@ -25,7 +25,7 @@ Partial Public Class MyMainForm
         Me.SetWindowTheme(StationList.Handle, "explorer", Nothing)
         ' Selecting Nodes(1) needs at least two top-level genres and sits outside the Try.
         GenreTree.SelectedNode = GenreTree.Nodes(1)
-        If RadiozSettings.RadiozToolStripMenuItem.Checked Then
+        If RadiozSettings.StartsMinimizedToolStripMenuItem.Checked Then
             Me.WindowState = FormWindowState.Minimized
         Else
             Me.WindowState = FormWindowState.Normal
@@ -58,11 +58,11 @@ Partial Public Class MyMainForm
             Next
             LogList.Items.Add(GenreTree.SelectedNode.Text)
             HistoryTab.Text = "(The list has " & LogList.Items.Count & " Stations)"
-            GetPauseMenuItem().Enabled = True
+            GetSaveListMenuItem().Enabled = True
         Catch
         End Try
     End Sub
-    Private Sub mnuAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutMenuItem.Click
+    Private Sub mnuAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FavoritesAddMenuItem.Click
         Me.AddToMyFavorites()
     End Sub
 End Class

@@ -2,16 +2,16 @@ Imports System.IO
 Partial Public Class MyMainForm
     Inherits System.Windows.Forms.Form
 
-    Private Const ExtendedStyleLayered As Integer = &H80000
-    Private Const ExtendedStyleCombined As Integer = &HA0000
-    Private Const ExtendedStyleMasked As Integer = &H90000
-    Private Const ThemeMessageCode As Integer = &H319
+    Private Const VolumeMuteCommand As Integer = &H80000
+    Private Const VolumeUpCommand As Integer = &HA0000
+    Private Const VolumeDownCommand As Integer = &H90000
+    Private Const AppCommandMessage As Integer = &H319
     ''PLAY BUTTON 
     Private Sub PlayButtonClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PlayButton.Click
         PlayMyRadio()
     End Sub
     ''REMOVE SELECTED
-    Private Sub RemoveSelectedClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles OptionsMenuItem.Click
+    Private Sub RemoveSelectedClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileDeleteMenuItem.Click
         Try
 
             For Each itm As ListViewItem In Me.StationList.SelectedItems
@@ -23,7 +23,7 @@ Partial Public Class MyMainForm
         End Try
     End Sub
     ''REMOVE ALL
-    Private Sub ClearListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles HideMenuItem.Click
+    Private Sub ClearListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileClearMenuItem.Click
         Me.StationList.Items.Clear()
         Me.StationsTab.Text = "Links: " + CStr(Me.StationList.Items.Count)
 
@@ -52,12 +52,12 @@ Partial Public Class MyMainForm
         Next
     End Sub
     ''ADD LINK BUTTON
-    Private Sub AddUrlClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles SixthMenuItem.Click, ShowMenuItem.Click
+    Private Sub AddUrlClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StationsAddMenuItem.Click, FileAddUrlMenuItem.Click
         AddURL.ShowDialog()
 
     End Sub
     ''SAVE PLAYLIST
-    Private Sub SaveListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PauseMenuItem.Click
+    Private Sub SaveListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles SaveListMenuItem.Click
         Try
             ' False overwrites any earlier file. Write errors are caught below and shown.
             Using writer As New StreamWriter(Application.StartupPath & "\StLoaDR.tXt", False)
@@ -72,7 +72,7 @@ Partial Public Class MyMainForm
 
     End Sub
     ''LOAD PLAYLIST
-    Private Sub LoadListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StopMenuItem.Click
+    Private Sub LoadListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles LoadListMenuItem.Click
         Me.LogList.Items.Clear()
         
         Try
@@ -80,16 +80,16 @@ Partial Public Class MyMainForm
             ' The list is cleared first, so a failed load leaves it empty.
             Me.LogList.Items.AddRange(File.ReadAllLines(Application.StartupPath & "\StloaDR.tXt"))
             Me.HistoryTab.Text = "Links: " + CStr(Me.LogList.Items.Count) + " (Loaded)"
-            Me.GetPauseMenuItem().Enabled = True
+            Me.GetSaveListMenuItem().Enabled = True
         Catch ex As Exception
             MsgBox("No playlist file was found!", MsgBoxStyle.Information, "Status")
             Me.HistoryTab.Text = "Links: " + CStr(Me.LogList.Items.Count) + " (not loaded)"
-            Me.GetPauseMenuItem().Enabled = False
+            Me.GetSaveListMenuItem().Enabled = False
         End Try
 
     End Sub
     ''SAVE BUTTON 
-    Private Sub ExportCsvClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileExitMenuItem.Click
+    Private Sub ExportCsvClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ExportStationsMenuItem.Click
         Try
             Dim itemcontent As String = String.Empty
             Dim path As String = Application.StartupPath & "\Radio.xml"
@@ -114,7 +114,7 @@ Partial Public Class MyMainForm
 
 
     End Sub
-    Private Sub ImportListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileAboutMenuItem.Click
+    Private Sub ImportListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ImportStationsMenuItem.Click
         Dim path As String = Application.StartupPath & "\Radio.xml"
         Try
             Dim Contents As String = My.Computer.FileSystem.ReadAllText(path)
@@ -141,67 +141,67 @@ Partial Public Class MyMainForm
                 ' duplicates.
                 Me.StationList.Items.AddRange(New ListViewItem() {radioStation})
                 Me.StationsTab.Text = "Links: " + CStr(Me.StationList.Items.Count) + " (Loaded)"
-                Me.GetAboutMenuItem().Enabled = True
+                Me.GetFavoritesAddMenuItem().Enabled = True
             Next
         Catch ex As Exception
             MsgBox("== ERROR ==" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Error while loading")
         End Try
     End Sub
     ''OPEN SETTINGS 
-    Private Sub SettingsClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles OpenMenuItem.Click, PlaySettingsMenuItem.Click
+    Private Sub SettingsClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileSettingsMenuItem.Click, PlaySettingsMenuItem.Click
         RadiozSettings.ShowDialog()
     End Sub
     ''TOGGLE MUTE
-    Private Sub ToggleMuteClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ExportMenuItem.Click
+    Private Sub ToggleMuteClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MuteMenuItem.Click
         ' Both branches send the same message, so only the menu text tracks the state. Any other
         ' text leaves it unchanged.
-        If Me.GetExportMenuItem().Text = "Dark Mode" Then
-            SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleLayered))
-            Me.GetExportMenuItem().Text = "Light Mode"
+        If Me.GetMuteMenuItem().Text = "Dark Mode" Then
+            SendMessageW(Me.Handle, AppCommandMessage, Me.Handle, New System.IntPtr(VolumeMuteCommand))
+            Me.GetMuteMenuItem().Text = "Light Mode"
 
-        ElseIf Me.GetExportMenuItem().Text = "Light Mode" Then
-            SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleLayered))
-            Me.GetExportMenuItem().Text = "Dark Mode"
+        ElseIf Me.GetMuteMenuItem().Text = "Light Mode" Then
+            SendMessageW(Me.Handle, AppCommandMessage, Me.Handle, New System.IntPtr(VolumeMuteCommand))
+            Me.GetMuteMenuItem().Text = "Dark Mode"
 
         End If
     End Sub
     ''VOLUME UP
-    Private Sub VolumeUpClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles NextMenuItem.Click
-        SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleCombined))
+    Private Sub VolumeUpClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles VolumeUpMenuItem.Click
+        SendMessageW(Me.Handle, AppCommandMessage, Me.Handle, New System.IntPtr(VolumeUpCommand))
     End Sub
     ''VOLUME DOWN
-    Private Sub VolumeDownClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PreviousMenuItem.Click
-        SendMessageW(Me.Handle, ThemeMessageCode, Me.Handle, New System.IntPtr(ExtendedStyleMasked))
+    Private Sub VolumeDownClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles VolumeDownMenuItem.Click
+        SendMessageW(Me.Handle, AppCommandMessage, Me.Handle, New System.IntPtr(VolumeDownCommand))
     End Sub
     ''MINIMIZE BUTTON
     Private Sub MinimizeClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MinimizeMenuItem.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
     ''CLOSE BUTTON
-    Private Sub ExitClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles AddMenuItem.Click
+    Private Sub ExitClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileExitMenuItem.Click
         
         End
     End Sub
     ''DEBUG LINK TEST
-    Private Sub AboutClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RecordMenuItem.Click
+    Private Sub AboutClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles AboutMenuItem.Click
         MsgBox("Please make sure if you added or choosed any link from the playlist." & vbCrLf & vbCrLf & "A remote link is required before debugging.", MsgBoxStyle.Information, "Information")
     End Sub
     ''CREDIT , VERSION 1.O
-    Private Sub CreditsClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FavoritesMenuItem.Click
+    Private Sub CreditsClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles CreditsMenuItem.Click
         Credits.ShowDialog()
     End Sub
     ''SHOW STATUS 
-    Private Sub HelpClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StationMenuItem.Click
+    Private Sub HelpClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles HelpMenuItem.Click
         MsgBox("Not implemented in the program.", MsgBoxStyle.Information, "Status")
     End Sub
     ''JUMP TO WEBPAGE 
-    Private Sub OpenHomepageClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles RefreshMenuItem.Click
+    Private Sub OpenHomepageClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles HomepageLinkMenuItem.Click
         Process.Start("http://links.example?isJumpToRadiozWeb=true")
     End Sub
-    Private Sub OpenSupportLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles EditMenuItem.Click
+    Private Sub OpenSupportLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles SupportLinkMenuItem.Click
         Process.Start("http://links.example?isJumpToSourceForgeWeb=true")
     End Sub
-    Private Sub OpenForumLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MuteMenuItem.Click
+    Private Sub OpenForumLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ForumLinkMenuItem.Click
         Process.Start("http://links.example?isJumpToKiwiRadioNet=true")
     End Sub
 End Class

@@ -16,16 +16,16 @@ Partial Public Class MyMainForm
     ''' WithEvents lets Handles clauses bind these items; assigning a new object to a field moves
     ''' its handlers onto that object.
     ''' </summary>
-    Friend WithEvents FirstMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents FavoritesClearMenuItem As System.Windows.Forms.MenuItem
     ''' <summary>
     ''' The classic ContextMenu holds MenuItem entries, not ToolStripMenuItem.
     ''' </summary>
     Friend WithEvents PopupContextMenu As System.Windows.Forms.ContextMenu
-    Friend WithEvents SecondMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents ThirdMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents FourthMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents FifthMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents SixthMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents StationsRemoveSelectedMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents StationsRemoveUnselectedMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents StationsClearMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents StationsOpenMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents StationsAddMenuItem As System.Windows.Forms.MenuItem
 #End Region
 
     Private Declare Unicode Function WritePrivateProfileStringW Lib "kernel32" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
@@ -36,8 +36,8 @@ Partial Public Class MyMainForm
     Friend Function GetStatusLabel() As System.Windows.Forms.ToolStripStatusLabel
         Return StatusStripLabel
     End Function
-    Friend Function GetVersionLabel() As System.Windows.Forms.ToolStripStatusLabel
-        Return VersionLabel
+    Friend Function GetSelectionLabel() As System.Windows.Forms.ToolStripStatusLabel
+        Return SelectionLabel
     End Function
     Friend Function GetTrayIcon() As System.Windows.Forms.NotifyIcon
         Return TrayIcon
@@ -45,25 +45,25 @@ Partial Public Class MyMainForm
     Friend Function GetContextMenu() As System.Windows.Forms.ContextMenu
         Return PopupContextMenu
     End Function
-    Friend Function GetPauseMenuItem() As System.Windows.Forms.MenuItem
-        Return PauseMenuItem
+    Friend Function GetSaveListMenuItem() As System.Windows.Forms.MenuItem
+        Return SaveListMenuItem
     End Function
-    Friend Function GetAboutMenuItem() As System.Windows.Forms.MenuItem
-        Return AboutMenuItem
+    Friend Function GetFavoritesAddMenuItem() As System.Windows.Forms.MenuItem
+        Return FavoritesAddMenuItem
     End Function
-    Friend Function GetExportMenuItem() As System.Windows.Forms.MenuItem
-        Return ExportMenuItem
+    Friend Function GetMuteMenuItem() As System.Windows.Forms.MenuItem
+        Return MuteMenuItem
     End Function
-    Friend Function GetSecondMenuItem() As System.Windows.Forms.MenuItem
-        Return SecondMenuItem
+    Friend Function GetStationsRemoveSelectedMenuItem() As System.Windows.Forms.MenuItem
+        Return StationsRemoveSelectedMenuItem
     End Function
-    Friend Function GetThirdMenuItem() As System.Windows.Forms.MenuItem
-        Return ThirdMenuItem
+    Friend Function GetStationsRemoveUnselectedMenuItem() As System.Windows.Forms.MenuItem
+        Return StationsRemoveUnselectedMenuItem
     End Function
-    Friend Function GetFourthMenuItem() As System.Windows.Forms.MenuItem
-        Return FourthMenuItem
+    Friend Function GetStationsClearMenuItem() As System.Windows.Forms.MenuItem
+        Return StationsClearMenuItem
     End Function
-    Friend Function GetFifthMenuItem() As System.Windows.Forms.MenuItem
-        Return FifthMenuItem
+    Friend Function GetStationsOpenMenuItem() As System.Windows.Forms.MenuItem
+        Return StationsOpenMenuItem
     End Function
 End Class

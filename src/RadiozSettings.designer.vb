@@ -29,8 +29,8 @@ Partial Class RadiozSettings
         Me.AutoStartCheckBox = New System.Windows.Forms.CheckBox
         Me.Divider = New Radioz.Separator
         Me.BringToFrontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.RadiozToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ChangeVolumeAccoridingToToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.StartsMinimizedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AdjustVolumeAutomaticallyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ShowEqualizerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SuspendLayout()
         '
@@ -126,7 +126,7 @@ Partial Class RadiozSettings
     Friend WithEvents SwitchViewCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents TopMostCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents BringToFrontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RadiozToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ChangeVolumeAccoridingToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartsMinimizedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdjustVolumeAutomaticallyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ShowEqualizerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

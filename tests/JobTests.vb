@@ -35,11 +35,11 @@ Public Module JobTests
 
     Public Sub Job02_SelectingANodeRunsTheDescriptionAndCategoryChecks()
         Window.GenreTree.SelectedNode = Window.GenreTree.Nodes(0)
-        Equal("Home", Window.VersionLabel.Text, "status bar: the hidden prefix and the node's text")
-        Check(Window.PlayButton.Enabled AndAlso Window.ExitMenuItem.Enabled AndAlso Window.SettingsMenuItem.Enabled AndAlso Window.OpenMenuItem2.Enabled, "Home counts as a station")
+        Equal("Home", Window.SelectionLabel.Text, "status bar: the hidden prefix and the node's text")
+        Check(Window.PlayButton.Enabled AndAlso Window.ExitMenuItem.Enabled AndAlso Window.SettingsMenuItem.Enabled AndAlso Window.AddToFavoritesMenuItem.Enabled, "Home counts as a station")
         Window.GenreTree.SelectedNode = Window.GenreTree.Nodes(2)
-        Equal("", Window.VersionLabel.Text, "status bar")
-        Check(Not (Window.PlayButton.Enabled OrElse Window.ExitMenuItem.Enabled OrElse Window.SettingsMenuItem.Enabled OrElse Window.OpenMenuItem2.Enabled), "an empty text matches the hidden category texts")
+        Equal("", Window.SelectionLabel.Text, "status bar")
+        Check(Not (Window.PlayButton.Enabled OrElse Window.ExitMenuItem.Enabled OrElse Window.SettingsMenuItem.Enabled OrElse Window.AddToFavoritesMenuItem.Enabled), "an empty text matches the hidden category texts")
     End Sub
 
     Public Sub Job03_PlayAndOpenRunPlayMyRadioOnTheSelectedNode()
@@ -61,11 +61,11 @@ Public Module JobTests
     Public Sub Job04_AddToFavoritesPutsTheNodeInHistoryOnce()
         Window.LogList.Items.Clear()
         Window.GenreTree.SelectedNode = Window.GenreTree.Nodes(0)
-        Window.OpenMenuItem2.PerformClick()
+        Window.AddToFavoritesMenuItem.PerformClick()
         Equal("Home", Window.LogList.Items(0), "History")
         Equal("(The list has 1 Stations)", Window.HistoryTab.Text, "tab")
-        Check(Window.PauseMenuItem.Enabled, "Save as is enabled")
-        For Each item As MenuItem In New MenuItem() {Window.SettingsMenuItem, Window.AboutMenuItem}
+        Check(Window.SaveListMenuItem.Enabled, "Save as is enabled")
+        For Each item As MenuItem In New MenuItem() {Window.SettingsMenuItem, Window.FavoritesAddMenuItem}
             Dim refusal As Form = Answer(AddressOf item.PerformClick)
             Check(refusal IsNot Nothing, item.Text & ": the repeated station is refused")
             Equal("Home Is already in your favorites list. Cannot add it again.", Message(refusal), "message")
@@ -75,37 +75,37 @@ Public Module JobTests
 
     Public Sub Job05_PlayingAFavoriteFromAPlaylistSendsTheBrowserToItsStream()
         File.WriteAllLines(ProgramFile("StLoaDR.tXt"), New String() {"FM99", "المصرية"})
-        Window.StopMenuItem.PerformClick()
+        Window.LoadListMenuItem.PerformClick()
         Window.LogList.SelectedIndex = 1
-        Window.RemoveMenuItem.PerformClick()
+        Window.FavoritesPlayMenuItem.PerformClick()
         Equal("http://io.mbc.net/mbcmasr?source=mbconline.com", Convert.ToString(Window.PreviewBrowser.Url), "browser")
     End Sub
 
     Public Sub Job06_ManagingFavoritesFollowsTheSelection()
         Window.LogList.Items.Clear()
         Window.LogList.Items.AddRange(New Object() {"A", "B", "C"})
-        Dim selectionBound As MenuItem() = {Window.RemoveMenuItem, Window.HelpMenuItem, Window.FavoriteMenuItem, Window.FirstMenuItem}
+        Dim selectionBound As MenuItem() = {Window.FavoritesPlayMenuItem, Window.FavoritesRemoveSelectedMenuItem, Window.FavoritesRemoveUnselectedMenuItem, Window.FavoritesClearMenuItem}
         Window.LogList.SelectedIndex = 1
         Check(selectionBound.All(Function(m) m.Enabled), "the History menu's items are enabled with a selection")
-        Window.HelpMenuItem.PerformClick()
+        Window.FavoritesRemoveSelectedMenuItem.PerformClick()
         Equal("A|C", String.Join("|", Window.LogList.Items.Cast(Of String)()), "after remove")
         Equal("Favorites (2)", Window.HistoryTab.Text, "tab")
         Window.LogList.SelectedIndex = 1
-        Window.FavoriteMenuItem.PerformClick()
+        Window.FavoritesRemoveUnselectedMenuItem.PerformClick()
         Equal("C", String.Join("|", Window.LogList.Items.Cast(Of String)()), "after remove all but selected")
-        Window.FirstMenuItem.PerformClick()
+        Window.FavoritesClearMenuItem.PerformClick()
         Equal("Favorites (0)", Window.HistoryTab.Text, "after remove all")
         Check(Not selectionBound.Any(Function(m) m.Enabled), "the History menu's items are disabled without entries")
-        Check(Window.ExportMenuItem.Enabled, "the mute item does not follow the History selection")
+        Check(Window.MuteMenuItem.Enabled, "the mute item does not follow the History selection")
     End Sub
 
     Public Sub Job07_SaveAsAndOpenKeepTheFavorites()
         Window.LogList.Items.Clear()
         Window.LogList.Items.AddRange(New Object() {"One", "Two"})
-        Window.PauseMenuItem.PerformClick()
+        Window.SaveListMenuItem.PerformClick()
         Equal("One|Two", String.Join("|", File.ReadAllLines(ProgramFile("StLoaDR.tXt"))), "StLoaDR.tXt")
         Window.LogList.Items.Clear()
-        Window.StopMenuItem.PerformClick()
+        Window.LoadListMenuItem.PerformClick()
         Equal("One|Two", String.Join("|", Window.LogList.Items.Cast(Of String)()), "opened")
         Equal("Links: 2 (Loaded)", Window.HistoryTab.Text, "tab")
     End Sub
@@ -115,7 +115,7 @@ Public Module JobTests
         Window.LogList.Items.Add("One")
         Dim notice As Form
         Using locked As New FileStream(ProgramFile("StLoaDR.tXt"), FileMode.Create, FileAccess.Write, FileShare.None)
-            notice = Answer(AddressOf Window.PauseMenuItem.PerformClick)
+            notice = Answer(AddressOf Window.SaveListMenuItem.PerformClick)
         End Using
         Check(notice IsNot Nothing, "a locked playlist file is reported")
         Equal("Error while saving", notice.Text, "title")
@@ -123,18 +123,18 @@ Public Module JobTests
 
     Public Sub Job07_OpenWithoutAPlaylistSaysSo()
         File.Delete(ProgramFile("StLoaDR.tXt"))
-        Dim notice As Form = Answer(AddressOf Window.StopMenuItem.PerformClick)
+        Dim notice As Form = Answer(AddressOf Window.LoadListMenuItem.PerformClick)
         Check(notice IsNot Nothing, "a message is shown")
         Equal("No playlist file was found!", Message(notice), "message")
         Equal("Links: 0 (not loaded)", Window.HistoryTab.Text, "tab")
-        Check(Not Window.PauseMenuItem.Enabled, "Save as is disabled")
+        Check(Not Window.SaveListMenuItem.Enabled, "Save as is disabled")
     End Sub
 
     Public Sub Job08_AddARadioFromTheDialog()
         Window.StationList.Items.Clear()
         Dim labels As String = Nothing
         Dim addEnabled As New List(Of Boolean)
-        Dim dialog As Form = Answer(AddressOf Window.SixthMenuItem.PerformClick, _
+        Dim dialog As Form = Answer(AddressOf Window.StationsAddMenuItem.PerformClick, _
             Sub(d)
                 Dim add As Radioz.AddURL = CType(d, Radioz.AddURL)
                 labels = add.UrlLabel.Text & "|" & add.NameLabel.Text
@@ -152,13 +152,13 @@ Public Module JobTests
         Dim row As ListViewItem = Window.StationList.Items(0)
         Equal("http://radio.example/live.pls|Live|Unknown|Genre...", String.Join("|", row.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text)), "row")
         Equal("Stations: 1 )", Window.StatusLabel.Text, "station count")
-        Check(Window.FileExitMenuItem.Enabled, "Save playlist is enabled")
+        Check(Window.ExportStationsMenuItem.Enabled, "Save playlist is enabled")
     End Sub
 
     Public Sub Job08_TheAddressRuleAndTheDuplicateDrop()
         Window.StationList.Items.Clear()
         Dim refused As New List(Of String)
-        Answer(AddressOf Window.ShowMenuItem.PerformClick, _
+        Answer(AddressOf Window.FileAddUrlMenuItem.PerformClick, _
             Sub(d)
                 Dim add As Radioz.AddURL = CType(d, Radioz.AddURL)
                 add.NameTextBox.Text = "Radio"
@@ -178,32 +178,32 @@ Public Module JobTests
         Window.StationList.Items.Add(New ListViewItem(New String() {"http://radio.example/first.pls", "First", "Rock", "Genre..."}))
         Window.StationList.Items.Add(New ListViewItem(New String() {"http://radio.example/second.m3u", "Second", "Jazz", "Genre..."}))
         Window.StationList.Items(1).Selected = True
-        Window.FifthMenuItem.PerformClick()
+        Window.StationsOpenMenuItem.PerformClick()
         Equal("http://radio.example/second.m3u", Convert.ToString(Window.PreviewBrowser.Url), "browser")
     End Sub
 
     Public Sub Job10_ManagingListedRadiosFollowsTheSelection()
-        Dim selectionBound As MenuItem() = {Window.SecondMenuItem, Window.ThirdMenuItem, Window.FourthMenuItem, Window.FifthMenuItem}
-        RemoveStations(Window.SecondMenuItem, Window.ThirdMenuItem, Window.FourthMenuItem, Function(n) "Web Favorites (" & n & ")")
+        Dim selectionBound As MenuItem() = {Window.StationsRemoveSelectedMenuItem, Window.StationsRemoveUnselectedMenuItem, Window.StationsClearMenuItem, Window.StationsOpenMenuItem}
+        RemoveStations(Window.StationsRemoveSelectedMenuItem, Window.StationsRemoveUnselectedMenuItem, Window.StationsClearMenuItem, Function(n) "Web Favorites (" & n & ")")
         Check(Not selectionBound.Take(3).Any(Function(m) m.Enabled), "remove items are disabled without rows")
         FillStations()
         Window.StationList.Items(1).Selected = True
         Check(selectionBound.All(Function(m) m.Enabled), "the Favorites-tab menu's items are enabled with a selection")
-        RemoveStations(Window.OptionsMenuItem, Window.FileRemoveMenuItem, Window.HideMenuItem, Function(n) "Links: " & n)
+        RemoveStations(Window.FileDeleteMenuItem, Window.FileRemoveMenuItem, Window.FileClearMenuItem, Function(n) "Links: " & n)
     End Sub
 
     Public Sub Job11_SavePlaylistAndRefreshKeepEveryRow()
         Window.StationList.Items.Clear()
         Window.StationList.Items.Add(New ListViewItem(New String() {"http://a.example/1.pls", "One", "Rock", "Genre..."}))
         Window.StationList.Items.Add(New ListViewItem(New String() {"http://a.example/2.m3u", "Two", "Jazz", "80's"}))
-        Window.FileExitMenuItem.PerformClick()
+        Window.ExportStationsMenuItem.PerformClick()
         Equal("http://a.example/1.pls|One|Rock|Genre...", File.ReadAllLines(ProgramFile("Radio.xml"))(0), "first line")
         Equal("http://a.example/2.m3u|Two|Jazz|80's", File.ReadAllLines(ProgramFile("Radio.xml"))(1), "second line")
         Window.StationList.Items.Clear()
-        Window.FileAboutMenuItem.PerformClick()
+        Window.ImportStationsMenuItem.PerformClick()
         Equal(2, Window.StationList.Items.Count, "rows read back")
         Equal("80's", Window.StationList.Items(1).SubItems(3).Text, "second row's category")
-        Check(Window.AboutMenuItem.Enabled, "refresh enables the History menu's add item")
+        Check(Window.FavoritesAddMenuItem.Enabled, "refresh enables the History menu's add item")
     End Sub
 
     Public Sub Job12_SettingsBoxesApplyAndWriteTheirValues()
@@ -211,7 +211,7 @@ Public Module JobTests
         Dim applied As New List(Of Boolean)
         Dim problem As Form = Nothing
         Dim runValue As Object = Nothing
-        Dim dialog As Form = Answer(AddressOf Window.OpenMenuItem.PerformClick, _
+        Dim dialog As Form = Answer(AddressOf Window.FileSettingsMenuItem.PerformClick, _
             Sub(d)
                 Dim settings As Radioz.RadiozSettings = CType(d, Radioz.RadiozSettings)
                 problem = Answer(Sub() settings.AutoStartCheckBox.Checked = True)
@@ -238,13 +238,13 @@ Public Module JobTests
     End Sub
 
     Public Sub Job13_TheMuteItemTurnsBetweenDarkAndLightMode()
-        Equal("Dark Mode", Window.ExportMenuItem.Text, "mute item")
-        Window.ExportMenuItem.PerformClick()
-        Equal("Light Mode", Window.ExportMenuItem.Text, "after mute")
-        Window.ExportMenuItem.PerformClick()
-        Equal("Dark Mode", Window.ExportMenuItem.Text, "after unmute")
-        Window.NextMenuItem.PerformClick()
-        Window.PreviousMenuItem.PerformClick()
+        Equal("Dark Mode", Window.MuteMenuItem.Text, "mute item")
+        Window.MuteMenuItem.PerformClick()
+        Equal("Light Mode", Window.MuteMenuItem.Text, "after mute")
+        Window.MuteMenuItem.PerformClick()
+        Equal("Dark Mode", Window.MuteMenuItem.Text, "after unmute")
+        Window.VolumeUpMenuItem.PerformClick()
+        Window.VolumeDownMenuItem.PerformClick()
     End Sub
 
     Public Sub Job14_MinimizeMinimizesTheWindow()
@@ -254,9 +254,9 @@ Public Module JobTests
     End Sub
 
     Public Sub Job15_MessagesAndCredits()
-        Equal("Please make sure if you added or choosed any link from the playlist." & vbCrLf & vbCrLf & "A remote link is required before debugging.", Message(Answer(AddressOf Window.RecordMenuItem.PerformClick)), "about")
-        Equal("Not implemented in the program.", Message(Answer(AddressOf Window.StationMenuItem.PerformClick)), "help")
-        Check(TypeOf Answer(AddressOf Window.FavoritesMenuItem.PerformClick) Is Radioz.Credits, "the credits dialog opens")
+        Equal("Please make sure if you added or choosed any link from the playlist." & vbCrLf & vbCrLf & "A remote link is required before debugging.", Message(Answer(AddressOf Window.AboutMenuItem.PerformClick)), "about")
+        Equal("Not implemented in the program.", Message(Answer(AddressOf Window.HelpMenuItem.PerformClick)), "help")
+        Check(TypeOf Answer(AddressOf Window.CreditsMenuItem.PerformClick) Is Radioz.Credits, "the credits dialog opens")
     End Sub
 
     ''' <summary>Rows A, B and C; B removed, then all but C, then all, each through its item.</summary>

@@ -15,7 +15,7 @@ Namespace My
             My.Forms.MyMainForm.Menu = My.Forms.MyMainForm.MainMenuBar
             My.Forms.MyMainForm.LogList.ContextMenu = My.Forms.MyMainForm.ListContextMenu
             My.Forms.MyMainForm.StationList.ContextMenu = My.Forms.MyMainForm.GetContextMenu
-            My.Forms.MyMainForm.GenreTree.ContextMenu = My.Forms.MyMainForm.TrayContextMenu
+            My.Forms.MyMainForm.GenreTree.ContextMenu = My.Forms.MyMainForm.TreeContextMenu
         End Sub
 
     End Class
