@@ -35,8 +35,7 @@ Public Class AddURL
             Exit Sub
         End If
 
-        Dim infoLabel As Label = MyMainForm.StatusLabel
-        infoLabel.Text = "Stations: " & MyMainForm.StationList.Items.Count & " )"
+        MyMainForm.StatusLabel.Text = "Stations: " & MyMainForm.StationList.Items.Count & " )"
         MyMainForm.ExportStationsMenuItem.Enabled = True
     End Sub
     Private Sub UrlTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UrlTextBox.TextChanged

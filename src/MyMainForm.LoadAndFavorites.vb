@@ -51,7 +51,7 @@ Partial Public Class MyMainForm
         Try
             ' The duplicate check is an exact, case-sensitive text comparison.
             For iR As Integer = 0 To LogList.Items.Count - 1
-                If LogList.Items(iR).ToString = GenreTree.SelectedNode.Text.ToString Then
+                If LogList.Items(iR).ToString = GenreTree.SelectedNode.Text Then
                     MessageBox.Show(GenreTree.SelectedNode.Text & " Is already in your favorites list. Cannot add it again.", "Error adding to favorites")
                     Exit Sub
                 End If
