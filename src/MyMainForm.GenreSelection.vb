@@ -10,7 +10,7 @@ Partial Public Class MyMainForm
 	''' from GenreTree() for every comparison, so one selection can run up to 115 description checks
 	''' plus 23 category checks.
 	''' </summary>
-	Private Sub TreeViewAfterSelect(ByVal e As Object, ByVal o As System.Windows.Forms.TreeViewEventArgs) Handles GenreTree.AfterSelect
+	Private Sub TreeViewAfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles GenreTree.AfterSelect
 		' The label shows one fixed resource prefix followed by the node text. It is set before
 		' any matching, so it updates even for nodes that match nothing below.
 		GetSelectionLabel().Text = AppText.TextResources.GetText(15328) & GenreTree().SelectedNode.Text

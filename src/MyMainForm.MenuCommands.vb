@@ -7,11 +7,11 @@ Partial Public Class MyMainForm
     Private Const VolumeDownCommand As Integer = &H90000
     Private Const AppCommandMessage As Integer = &H319
     ''PLAY BUTTON 
-    Private Sub PlayButtonClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles PlayButton.Click
+    Private Sub PlayButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayButton.Click
         PlayMyRadio()
     End Sub
     ''REMOVE SELECTED
-    Private Sub RemoveSelectedClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileDeleteMenuItem.Click
+    Private Sub RemoveSelectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileDeleteMenuItem.Click
         Try
 
             For Each itm As ListViewItem In Me.StationList.SelectedItems
@@ -23,13 +23,13 @@ Partial Public Class MyMainForm
         End Try
     End Sub
     ''REMOVE ALL
-    Private Sub ClearListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileClearMenuItem.Click
+    Private Sub ClearListClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileClearMenuItem.Click
         Me.StationList.Items.Clear()
         Me.StationsTab.Text = "Links: " + CStr(Me.StationList.Items.Count)
 
     End Sub
     ''REMOVE UNSELECTED
-    Private Sub RemoveUnselectedClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileRemoveMenuItem.Click
+    Private Sub RemoveUnselectedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileRemoveMenuItem.Click
         ' With nothing selected the list is left untouched, and SelectedItems(0) below is never
         ' read on an empty selection.
         If Me.StationList.SelectedItems.Count = 0 Then
@@ -52,12 +52,12 @@ Partial Public Class MyMainForm
         Next
     End Sub
     ''ADD LINK BUTTON
-    Private Sub AddUrlClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles StationsAddMenuItem.Click, FileAddUrlMenuItem.Click
+    Private Sub AddUrlClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StationsAddMenuItem.Click, FileAddUrlMenuItem.Click
         AddURL.ShowDialog()
 
     End Sub
     ''SAVE PLAYLIST
-    Private Sub SaveListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles SaveListMenuItem.Click
+    Private Sub SaveListClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveListMenuItem.Click
         Try
             ' False overwrites any earlier file. Write errors are caught below and shown.
             Using writer As New StreamWriter(Application.StartupPath & "\StLoaDR.tXt", False)
@@ -72,7 +72,7 @@ Partial Public Class MyMainForm
 
     End Sub
     ''LOAD PLAYLIST
-    Private Sub LoadListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles LoadListMenuItem.Click
+    Private Sub LoadListClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadListMenuItem.Click
         Me.LogList.Items.Clear()
         
         Try
@@ -89,7 +89,7 @@ Partial Public Class MyMainForm
 
     End Sub
     ''SAVE BUTTON 
-    Private Sub ExportCsvClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ExportStationsMenuItem.Click
+    Private Sub ExportCsvClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportStationsMenuItem.Click
         Try
             Dim itemcontent As String = String.Empty
             Dim path As String = Application.StartupPath & "\Radio.xml"
@@ -114,7 +114,7 @@ Partial Public Class MyMainForm
 
 
     End Sub
-    Private Sub ImportListClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ImportStationsMenuItem.Click
+    Private Sub ImportListClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportStationsMenuItem.Click
         Dim path As String = Application.StartupPath & "\Radio.xml"
         Try
             Dim Contents As String = My.Computer.FileSystem.ReadAllText(path)
@@ -148,11 +148,11 @@ Partial Public Class MyMainForm
         End Try
     End Sub
     ''OPEN SETTINGS 
-    Private Sub SettingsClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileSettingsMenuItem.Click, PlaySettingsMenuItem.Click
+    Private Sub SettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileSettingsMenuItem.Click, PlaySettingsMenuItem.Click
         RadiozSettings.ShowDialog()
     End Sub
     ''TOGGLE MUTE
-    Private Sub ToggleMuteClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MuteMenuItem.Click
+    Private Sub ToggleMuteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MuteMenuItem.Click
         ' Both branches send the same message, so only the menu text tracks the state. Any other
         ' text leaves it unchanged.
         If Me.GetMuteMenuItem().Text = "Dark Mode" Then
@@ -166,42 +166,42 @@ Partial Public Class MyMainForm
         End If
     End Sub
     ''VOLUME UP
-    Private Sub VolumeUpClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles VolumeUpMenuItem.Click
+    Private Sub VolumeUpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeUpMenuItem.Click
         SendMessageW(Me.Handle, AppCommandMessage, Me.Handle, New System.IntPtr(VolumeUpCommand))
     End Sub
     ''VOLUME DOWN
-    Private Sub VolumeDownClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles VolumeDownMenuItem.Click
+    Private Sub VolumeDownClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VolumeDownMenuItem.Click
         SendMessageW(Me.Handle, AppCommandMessage, Me.Handle, New System.IntPtr(VolumeDownCommand))
     End Sub
     ''MINIMIZE BUTTON
-    Private Sub MinimizeClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MinimizeMenuItem.Click
+    Private Sub MinimizeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimizeMenuItem.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
     ''CLOSE BUTTON
-    Private Sub ExitClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles FileExitMenuItem.Click
+    Private Sub ExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileExitMenuItem.Click
         
         End
     End Sub
     ''DEBUG LINK TEST
-    Private Sub AboutClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles AboutMenuItem.Click
+    Private Sub AboutClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutMenuItem.Click
         MsgBox("Please make sure if you added or choosed any link from the playlist." & vbCrLf & vbCrLf & "A remote link is required before debugging.", MsgBoxStyle.Information, "Information")
     End Sub
     ''CREDIT , VERSION 1.O
-    Private Sub CreditsClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles CreditsMenuItem.Click
+    Private Sub CreditsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreditsMenuItem.Click
         Credits.ShowDialog()
     End Sub
     ''SHOW STATUS 
-    Private Sub HelpClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles HelpMenuItem.Click
+    Private Sub HelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpMenuItem.Click
         MsgBox("Not implemented in the program.", MsgBoxStyle.Information, "Status")
     End Sub
     ''JUMP TO WEBPAGE 
-    Private Sub OpenHomepageClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles HomepageLinkMenuItem.Click
+    Private Sub OpenHomepageClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomepageLinkMenuItem.Click
         Process.Start("http://links.example?isJumpToRadiozWeb=true")
     End Sub
-    Private Sub OpenSupportLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles SupportLinkMenuItem.Click
+    Private Sub OpenSupportLinkClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupportLinkMenuItem.Click
         Process.Start("http://links.example?isJumpToSourceForgeWeb=true")
     End Sub
-    Private Sub OpenForumLinkClick(ByVal e As System.Object, ByVal o As System.EventArgs) Handles ForumLinkMenuItem.Click
+    Private Sub OpenForumLinkClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForumLinkMenuItem.Click
         Process.Start("http://links.example?isJumpToKiwiRadioNet=true")
     End Sub
 End Class
